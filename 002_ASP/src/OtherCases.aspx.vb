@@ -320,7 +320,7 @@ Public Class _OtherCases
     End Sub
     Protected Sub CreateXMLRequest(ByVal strOperationKeyword As String, ByVal strValue1 As String, Optional ByVal strvalue2 As String = "")
         Dim newElem As XmlNode
-        Dim xmlDoc As New Xml.XmlDocument
+        Dim xmlDoc As New System.Xml.XmlDocument
         xmlDoc.AppendChild(xmlDoc.CreateProcessingInstruction("xml", "version=""1.0"""))
         Dim root As XmlElement = xmlDoc.CreateElement("SupportRequest")
         With root

@@ -257,11 +257,11 @@ Partial Public Class _LoadEmail
     End Sub
 
     Protected Sub CreateXMLRequest(ByVal blnData As Boolean, ByVal strOperationKeyword As String, ByVal strValue1 As String, Optional ByVal strvalue2 As String = "")
-        Dim XMLRequestElement As Xml.XmlElement
+        Dim XMLRequestElement As System.Xml.XmlElement
 
         Dim xmlNode As XmlNode
 
-        Dim XMLDoc As New Xml.XmlDocument
+        Dim XMLDoc As New System.Xml.XmlDocument
         XMLDoc.AppendChild(XMLDoc.CreateProcessingInstruction("xml", "version=""1.0"""))
         XMLRequestElement = XMLDoc.CreateElement("SupportRequest")
         With XMLRequestElement
