@@ -1,5 +1,6 @@
 Partial Public Class TWA_default
     Inherits System.Web.UI.Page
+    Implements System.Web.SessionState.IRequiresSessionState
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' A missing session value means not signed in. Redirect ends the request, so the label is

@@ -1,4 +1,4 @@
-<%@ Control Language="vb" AutoEventWireup="true" CodeBehind="header.ascx.vb" Inherits="ASP.header" %>
+<%@ Control Language="C#" AutoEventWireup="true" CodeBehind="header.ascx.vb" Inherits="ASP.header" %>
 <table cellpadding="0" cellspacing="0" style="border-color: #6699FF; border-style: solid; border-width: 1px;
     width: 100%; height: 65px; background-color:  #6699FF">
         <tr>

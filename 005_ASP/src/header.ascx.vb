@@ -2,6 +2,12 @@ Namespace ASP
 Public Partial Class header
     Inherits System.Web.UI.UserControl
 
+    Protected Overrides Sub OnInit(ByVal e As System.EventArgs)
+        ' Pages build the header with New header(): its controls then come from header.ascx.
+        If Me.GetType() Is GetType(header) Then Controls.Add(LoadControl("~/header.ascx"))
+        MyBase.OnInit(e)
+    End Sub
+
     Public Sub Page_Load()
         Try
             If Not (Session("MySession") Is Nothing) Then
