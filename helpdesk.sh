@@ -9,6 +9,8 @@ set -e
 cd "$(dirname "$0")"
 ROOT=$(pwd)
 RUN=$ROOT/run
+# HELPDESK_PORT moves both sites (technician on it, customer on the next) and their FastCGI ports (+1000).
+TECH=${HELPDESK_PORT:-8081}; CUST=$((TECH + 1))
 export MONO_IOMAP=all
 
 build() {
@@ -38,10 +40,10 @@ http {
   client_body_temp_path $RUN/nginx-body;
   fastcgi_temp_path $RUN/nginx-fastcgi;
   client_max_body_size 20m;
-  server { listen 127.0.0.1:8081; root $RUN/technician; index default.aspx;
-    location / { include /etc/nginx/fastcgi_params; fastcgi_param PATH_INFO ""; fastcgi_param SCRIPT_FILENAME \$document_root\$fastcgi_script_name; fastcgi_pass 127.0.0.1:9081; } }
-  server { listen 127.0.0.1:8082; root $RUN/customer; index default.aspx;
-    location / { include /etc/nginx/fastcgi_params; fastcgi_param PATH_INFO ""; fastcgi_param SCRIPT_FILENAME \$document_root\$fastcgi_script_name; fastcgi_pass 127.0.0.1:9082; } }
+  server { listen 127.0.0.1:$TECH; root $RUN/technician; index default.aspx;
+    location / { include /etc/nginx/fastcgi_params; fastcgi_param PATH_INFO ""; fastcgi_param SCRIPT_FILENAME \$document_root\$fastcgi_script_name; fastcgi_pass 127.0.0.1:$((TECH + 1000)); } }
+  server { listen 127.0.0.1:$CUST; root $RUN/customer; index default.aspx;
+    location / { include /etc/nginx/fastcgi_params; fastcgi_param PATH_INFO ""; fastcgi_param SCRIPT_FILENAME \$document_root\$fastcgi_script_name; fastcgi_pass 127.0.0.1:$((CUST + 1000)); } }
 }
 CONF
 }
@@ -58,7 +60,7 @@ stop() {
 start() {
   stop
   layout
-  for site in technician:9081 customer:9082; do
+  for site in technician:$((TECH + 1000)) customer:$((CUST + 1000)); do
     name=${site%%:*}; port=${site##*:}
     fastcgi-mono-server4 /applications=/:"$RUN/$name" /socket=tcp:127.0.0.1:$port > "$RUN/fastcgi-$name.log" 2>&1 &
     echo $! > "$RUN/fastcgi-$name.pid"
@@ -68,12 +70,12 @@ start() {
     echo $! > "$RUN/backend.pid"
   fi
   nginx -c "$RUN/nginx.conf" -p "$RUN"
-  for url in http://127.0.0.1:8081/login.aspx http://127.0.0.1:8082/default.aspx; do
+  for url in http://127.0.0.1:$TECH/login.aspx http://127.0.0.1:$CUST/default.aspx; do
     for i in $(seq 1 60); do
       case "$(curl -s -o /dev/null -m 60 -w '%{http_code}' "$url")" in 000|502) sleep 1 ;; *) break ;; esac
     done
   done
-  echo "technician site: http://127.0.0.1:8081/login.aspx  customer site: http://127.0.0.1:8082/default.aspx"
+  echo "technician site: http://127.0.0.1:$TECH/login.aspx  customer site: http://127.0.0.1:$CUST/default.aspx"
 }
 
 case "${1:-start}" in

@@ -12,8 +12,10 @@ Imports System.Web
 ''' checked boxes), plus the fields a test gives.
 ''' </summary>
 Public Class Browser
-    Public Const Technician As String = "http://127.0.0.1:8081/"
-    Public Const Customer As String = "http://127.0.0.1:8082/"
+    ' The sites' ports: HELPDESK_PORT as helpdesk.sh takes it (technician site on it, customer site on the next).
+    Private Shared ReadOnly Port As Integer = CInt(If(Environment.GetEnvironmentVariable("HELPDESK_PORT"), "8081"))
+    Public Shared ReadOnly Technician As String = "http://127.0.0.1:" & Port & "/"
+    Public Shared ReadOnly Customer As String = "http://127.0.0.1:" & (Port + 1) & "/"
 
     Private ReadOnly client As HttpClient
     Public Property Html As String = ""
@@ -86,6 +88,16 @@ Public Class Browser
     Private Shared Function Attribute(tag As String, name As String) As String
         Return HttpUtility.HtmlDecode(Regex.Match(tag, "\s" & name & "=""([^""]*)""", RegexOptions.IgnoreCase).Groups(1).Value)
     End Function
+
+    ''' <summary>Pauses (or resumes) the back end stand-in that helpdesk.sh started, as if it were stopped.</summary>
+    Public Shared Sub PauseBackend(Optional pause As Boolean = True)
+        Dim folder = AppDomain.CurrentDomain.BaseDirectory
+        Do Until IO.File.Exists(IO.Path.Combine(folder, "helpdesk.sh"))
+            folder = IO.Path.GetDirectoryName(folder.TrimEnd("/"c))
+        Loop
+        Dim pid = IO.File.ReadAllText(IO.Path.Combine(folder, "run", "backend.pid")).Trim()
+        Process.Start("kill", If(pause, "-STOP ", "-CONT ") & pid).WaitForExit()
+    End Sub
 
     ''' <summary>Signs a sample technician in on the technician site.</summary>
     Public Shared Function SignedInTechnician(Optional email As String = "john.smith@helpdesk.local", Optional password As String = "john123") As Browser
