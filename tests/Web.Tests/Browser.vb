@@ -106,4 +106,12 @@ Public Class Browser
         b.Post("txtUsername=" & email, "txtPassword=" & password, "btnLogin=Login")
         Return b
     End Function
+
+    ''' <summary>Signs a customer in on the customer site (login.aspx: e-mail only).</summary>
+    Public Shared Function SignedInCustomer(Optional email As String = "alice.brown@example.com") As Browser
+        Dim b As New Browser(Customer)
+        b.Open("login.aspx")
+        b.Post("txtEmail=" & email, "btnLogin=Login")
+        Return b
+    End Function
 End Class
