@@ -78,6 +78,12 @@ Public Class confirmation_aspx
         Server.ScriptTimeout = 30000000
     End Sub
 
+    Protected Overrides ReadOnly Property SupportAutoEvents As Boolean
+        Get
+            Return False
+        End Get
+    End Property
+
     <DebuggerNonUserCode()> _
     Private Function __BuildControl__control5() As HtmlTableCell
         Dim cell As New HtmlTableCell("td")

@@ -34,6 +34,7 @@ Partial Class _CaseStatus
             objFileInfo = Nothing
 
             CreateXMLRequest("SCO_CASE_STATUS", txtCaseID.Text, txtEmail.Text)
+            lblTimeOut.Text = "0"
 
             ProgressStatus("Please wait... your query is being processed...")
             TimerStatus.Enabled = True

@@ -5,6 +5,7 @@ Imports System.Xml
 
 Partial Public Class _newCase
     Inherits System.Web.UI.Page
+    Implements System.Web.SessionState.IRequiresSessionState
 
     Dim dicList As New ArrayList
 

@@ -101,7 +101,7 @@ Partial Class _SupportRequest
 
       Dim obj As ListItem
 
-      Dim strXMLPath As String = Server.MapPath(".") & "\bin\" & strXMLName
+      Dim strXMLPath As String = Server.MapPath(".") & "\Bin\" & strXMLName
       Dim infFile As New System.IO.FileInfo(strXMLPath)
       ' The "--Choose--" entry is added only when the file exists, so it is always index 0.
       ' WriteSupportCaseXML relies on this and treats SelectedIndex > 0 as a real choice. A

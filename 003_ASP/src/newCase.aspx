@@ -1,6 +1,5 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeFile="newCase.aspx.vb" Inherits="_newCase" EnableEventValidation="false" %>
-<%@ Register Src="footerMyArea.ascx" TagName="footerMyArea" TagPrefix="uc1" %>
-<%@ Register Src="headerMyArea.ascx" TagName="headerMyArea" TagPrefix="uc1" %>
+<%@ Page Language="C#" AutoEventWireup="false" Inherits="_newCase" EnableEventValidation="false" %>
+<%@ Register Namespace="ASP" Assembly="App001" TagPrefix="uc1" %>
 <%@ Register Assembly="WYSIWYGEditor" Namespace="InnovaStudio" TagPrefix="innovaeditor" %>
 
 <!DOCTYPE html PUBLIC "-//W3C//DTD XHTML 1.0 Transitional//EN" "http://www.w3.org/TR/xhtml1/DTD/xhtml1-transitional.dtd">
@@ -184,7 +183,7 @@
                                     &nbsp;</td>
                                 <td class="styleData">
                                     <asp:DropDownList ID="ddlAsset" runat="server" AutoPostBack="True" Height="22px" 
-                                        Width="180px" onselectedindexchanged="ddlAsset_SelectedIndexChanged">
+                                        Width="180px">
                                         <asp:ListItem Text="Existing"></asp:ListItem>
                                         <asp:ListItem Text="New"></asp:ListItem>
                                     </asp:DropDownList>
@@ -247,7 +246,7 @@
                     </td>
                     <td width="500" valign="middle" bgcolor="#E0DFE3" align="right">
                          <table><tr><td>Click Submit to post the support request&gt;&gt;</td><td>                         <asp:Button ID="btnSubmit" runat="server" Height="24px" Text="Submit" 
-                                Width="140px" onclick="btnSubmit_Click" />
+                                Width="140px" />
                          <input size="24" style="font-size: 10pt; width: 80px;" type="reset" value="Clear" id="Reset1" runat="server"></td>
                     </tr>
                     <tr>
@@ -262,6 +261,38 @@
                             <table>
                                 <tr>
                                     <td>
+                        <b>Attachments</b><hr />
+                        Choose a file and click "Upload file"; do it again for each further file.
+                        The uploaded files are listed below and sent with the request.<br />
+                        <iframe id="frameUpload" src="fileuploader.aspx" width="480" height="32" frameborder="0"
+                            scrolling="no" onload="attachUpload(this)"></iframe>
+                        <script type="text/javascript">
+                        // The upload frame holds fileuploader.aspx: its "Upload file" button posts the chosen file,
+                        // and the answer calls photoUploadComplete(name, isError) on this page.
+                        function attachUpload(frame) {
+                            var doc = frame.contentWindow.document;
+                            var button = doc.getElementById('btnUpload');
+                            if (!button) return;
+                            button.onclick = function () {
+                                if (doc.getElementById('filPhoto').value == '') return;
+                                button.disabled = true;
+                                button.value = 'Uploading...';
+                                doc.forms[0].submit();
+                            };
+                        }
+                        // Adds the uploaded file's name and a line break to HiddenField1 (the list that is sent)
+                        // and shows the list in TextBox1.
+                        function photoUploadComplete(name, isError) {
+                            if (isError) {
+                                alert('The file ' + name + ' could not be uploaded.');
+                                return;
+                            }
+                            var list = document.getElementById('HiddenField1');
+                            list.value = list.value + name + '\r\n';
+                            document.getElementById('TextBox1').value = list.value.replace(/\r\n$/, '').replace(/\r\n/g, '; ');
+                        }
+                        </script>
+                        <br />Attached files:<br />
                        <asp:TextBox ID="TextBox1" runat="server" Height="36px" Width="476px" 
                             BackColor="#E0DFE3" BorderStyle="None" Wrap="False"></asp:TextBox>
                         <asp:HiddenField ID="HiddenField1" runat="server" />

@@ -34,6 +34,12 @@ Namespace ASP
             Me.Server.ScriptTimeout = 30000000
         End Sub
 
+        Protected Overrides ReadOnly Property SupportAutoEvents As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
         <DebuggerNonUserCode()>
         Private Function __BuildControlScriptManager1() As ScriptManager
             Dim ctrl As New ScriptManager()
@@ -50,7 +56,6 @@ Namespace ASP
             ctrl.Interval = 8000
             Dim parser As IParserAccessor = ctrl
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            "))
-            AddHandler ctrl.Tick, AddressOf Me.TimerStatus_Tick
             Return ctrl
         End Function
 
@@ -359,7 +364,6 @@ Namespace ASP
             ctrl.Height = New Unit(24.0R, UnitType.Pixel)
             ctrl.Text = "Submit"
             ctrl.Width = New Unit(91.0R, UnitType.Pixel)
-            AddHandler ctrl.Click, AddressOf Me.btnSubmit_Click
             Return ctrl
         End Function
 

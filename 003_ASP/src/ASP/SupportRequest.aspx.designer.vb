@@ -33,6 +33,12 @@ Public Class supportrequest_aspx
         Me.Server.ScriptTimeout = 30000000
     End Sub
 
+    Protected Overrides ReadOnly Property SupportAutoEvents As Boolean
+        Get
+            Return False
+        End Get
+    End Property
+
     <DebuggerNonUserCode()> _
     Private Function __BuildControlScriptManager1() As ScriptManager
         Dim __ctrl As New ScriptManager()
@@ -1073,7 +1079,6 @@ Public Class supportrequest_aspx
         __ctrl.Height = New Unit(22, UnitType.Pixel)
         __ctrl.Width = New Unit(180, UnitType.Pixel)
         Me.__BuildControl__control66(__ctrl.Items)
-        AddHandler __ctrl.SelectedIndexChanged, AddressOf Me.ddlAsset_SelectedIndexChanged
         Return __ctrl
     End Function
 
@@ -1503,7 +1508,6 @@ Public Class supportrequest_aspx
         __ctrl.Height = New Unit(24, UnitType.Pixel)
         __ctrl.Text = "Submit"
         __ctrl.Width = New Unit(140, UnitType.Pixel)
-        AddHandler __ctrl.Click, AddressOf Me.btnSubmit_Click
         Return __ctrl
     End Function
 
