@@ -14,7 +14,7 @@ TECH=${HELPDESK_PORT:-8081}; CUST=$((TECH + 1))
 export MONO_IOMAP=all
 
 build() {
-  dotnet build Helpdesk.slnx -nologo -v q
+  dotnet build Helpdesk.slnx -nologo -v q -clp:ErrorsOnly
 }
 
 layout() {
@@ -88,7 +88,7 @@ case "${1:-start}" in
     if [ -z "$DISPLAY" ]; then Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 & xvfb=$!; export DISPLAY=:99; fi
     status=0
     dotnet test Helpdesk.slnx --no-build -nologo || status=$?
-    [ -n "$xvfb" ] && kill $xvfb
+    [ -n "$xvfb" ] && kill $xvfb 2>/dev/null || true
     stop
     exit $status ;;
   *) echo "usage: bash helpdesk.sh build|start|stop|test"; exit 2 ;;
