@@ -84,6 +84,7 @@ case "${1:-start}" in
   stop) stop ;;
   test)
     build
+    trap stop EXIT
     start
     if [ -z "$DISPLAY" ]; then Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 & xvfb=$!; export DISPLAY=:99; fi
     status=0
