@@ -66,6 +66,7 @@ start() {
     echo $! > "$RUN/fastcgi-$name.pid"
   done
   if [ -f stubs/Backend/bin/Debug/Backend.exe ]; then
+    rm -rf "$RUN/store"
     mono stubs/Backend/bin/Debug/Backend.exe "$RUN/store" technician="$RUN/technician/Temp" customer="$RUN/customer/Temp" > "$RUN/backend.log" 2>&1 &
     echo $! > "$RUN/backend.pid"
   fi
