@@ -264,7 +264,7 @@
                         <b>Attachments</b><hr />
                         Choose a file and click "Upload file"; do it again for each further file.
                         The uploaded files are listed below and sent with the request.<br />
-                        <iframe id="frameUpload" src="fileuploader.aspx" width="480" height="32" frameborder="0"
+                        <iframe id="frameUpload" src="fileuploader.aspx" width="480" height="56" frameborder="0"
                             scrolling="no" onload="attachUpload(this)"></iframe>
                         <script type="text/javascript">
                         // The upload frame holds fileuploader.aspx: its "Upload file" button posts the chosen file,
