@@ -33,6 +33,12 @@ Public Class kb_aspx
         Me.Server.ScriptTimeout = 30000000
     End Sub
 
+    Protected Overrides ReadOnly Property SupportAutoEvents() As Boolean
+        Get
+            Return False
+        End Get
+    End Property
+
     <DebuggerNonUserCode()>
     Private Function __BuildControlScriptManager1() As ScriptManager
         Dim manager As New ScriptManager()
@@ -61,7 +67,6 @@ Public Class kb_aspx
         list.Font.Size = New FontUnit(New Unit(8.0R, UnitType.Point))
         list.Height = New Unit(22.0R, UnitType.Pixel)
         list.Width = New Unit(200.0R, UnitType.Pixel)
-        AddHandler list.SelectedIndexChanged, AddressOf Me.ddlProblemCategory_SelectedIndexChanged
         Return list
     End Function
 
