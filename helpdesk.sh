@@ -40,9 +40,9 @@ http {
   client_body_temp_path $RUN/nginx-body;
   fastcgi_temp_path $RUN/nginx-fastcgi;
   client_max_body_size 20m;
-  server { listen 127.0.0.1:$TECH; root $RUN/technician; index default.aspx;
+  server { listen 127.0.0.1:$TECH; root $RUN/technician; location = / { rewrite ^ /default.aspx last; }
     location / { include /etc/nginx/fastcgi_params; fastcgi_param PATH_INFO ""; fastcgi_param SCRIPT_FILENAME \$document_root\$fastcgi_script_name; fastcgi_pass 127.0.0.1:$((TECH + 1000)); } }
-  server { listen 127.0.0.1:$CUST; root $RUN/customer; index default.aspx;
+  server { listen 127.0.0.1:$CUST; root $RUN/customer; location = / { rewrite ^ /default.aspx last; }
     location / { include /etc/nginx/fastcgi_params; fastcgi_param PATH_INFO ""; fastcgi_param SCRIPT_FILENAME \$document_root\$fastcgi_script_name; fastcgi_pass 127.0.0.1:$((CUST + 1000)); } }
 }
 CONF
