@@ -13,8 +13,8 @@ Partial Class _Confirmation
         Else
             lblTechnicianEmail.Text = Session("MySession")
             ' lblTimeOut is a hidden label that carries elapsed milliseconds as text between timer
-            ' postbacks. "0" restarts the count.
-            lblTimeOut.Text = "0"
+            ' postbacks. "0" starts the count when the page opens; the ticks carry it on.
+            If Not IsPostBack Then lblTimeOut.Text = "0"
             spanConfirmation.Visible = False
             spanTimeOutCase.Visible = False
             ProgressCase("Please wait... checking for case allotment confirmation...")

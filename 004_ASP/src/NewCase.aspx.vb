@@ -6,6 +6,7 @@ Imports System.Configuration
 
 Partial Public Class _NewCase
     Inherits System.Web.UI.Page
+    Implements System.Web.SessionState.IRequiresSessionState
 
     Dim dicList As New ArrayList
     Private Const CHOOSE As String = "--Choose--"
@@ -118,7 +119,7 @@ Partial Public Class _NewCase
         fillProblemType(ddlProblemCategory.SelectedItem.Text)
     End Sub
 
-    Protected Sub ddlCaller_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlAsset.SelectedIndexChanged
+    Protected Sub ddlCaller_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlCaller.SelectedIndexChanged
         ResetCallerFields()
         If Me.ddlCaller.SelectedIndex = 0 Then 'Existing caller
             ShowCallerFields(False)
@@ -368,7 +369,7 @@ Partial Public Class _NewCase
         End If
     End Sub
 
-    Protected Sub ddlAssetName_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlAsset.SelectedIndexChanged
+    Protected Sub ddlAssetName_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlAssetName.SelectedIndexChanged
         GetAssetDetail(ddlAssetName.Text)
     End Sub
 

@@ -1,9 +1,9 @@
-<%@ Page Language="VB" AutoEventWireup="false" EnableEventValidation="false"
-    CodeFile="newcase.aspx.vb" Inherits="_NewCase" %>
+<%@ Page Language="C#" AutoEventWireup="false" EnableEventValidation="false"
+    Inherits="ASP.newcase_aspx" ClassName="newcase_markup" %>
 <%@ Import Namespace = "InnovaStudio" %>
 <%@ Register Assembly="WYSIWYGEditor" Namespace="InnovaStudio" TagPrefix="is" %>
-<%@ Register Src="~/header.ascx" TagName="header" TagPrefix="uc" %>
-<%@ Register Src="~/footer.ascx" TagName="Footer" TagPrefix="uc" %>
+<%@ Register Assembly="App002" Namespace="ASP" TagPrefix="uc" %>
+<%@ Register Assembly="App005" Namespace="ASP" TagPrefix="uf" %>
 
     
 <head>
@@ -14,7 +14,7 @@
 <!--
 function AddTechnician()
 {
-document.getElementById('MainContent_txtTechnicianList').value = document.getElementById('MainContent_txtTechnicianList').value + document.getElementById('MainContent_ddlTechnicians').options[document.getElementById('MainContent_ddlTechnicians').selectedIndex].text + ' ; ';
+document.getElementById('txtTechnicianList').value = document.getElementById('txtTechnicianList').value + document.getElementById('ddlTechnicians').options[document.getElementById('ddlTechnicians').selectedIndex].text + '\r\n';
 }
 function tdbtn_onclick() {
 
@@ -79,18 +79,19 @@ function UploadFile(){
 		    <asp:ScriptManager ID="ScriptManager1" runat="server">
 		    </asp:ScriptManager>
 		    
-                    <table cellpadding="4" style="width: 800px" cellspacing="0">
                         <asp:UpdatePanel ID="UpdatePanel1" runat="server">
             <ContentTemplate>
+                    <table cellpadding="4" style="width: 800px" cellspacing="0">
                         <tr>
                             <td width="800" valign="top" colspan="2">
                                 <uc:header id="TopHeader" runat="server" />
                                 &nbsp; New Case
-                                <asp:TextBox ID="txtSubject" runat="server" Height="15px" Width="600px"></asp:TextBox>
+                                <br />Subject&nbsp;<asp:TextBox ID="txtSubject" runat="server" Height="15px" Width="600px"></asp:TextBox>
                             </td>
                         </tr>
                         <tr>
                             <td bgcolor="#E0DFE3" colspan="2" valign="top" width="800">
+                                Description<br />
                                 <is:wysiwygeditor Height="102px" id="oEdit1" runat="server" 
                                     scriptPath="scripts/" UseTab="false" Width="800px"></is:wysiwygeditor>
                             </td>
@@ -113,8 +114,8 @@ function UploadFile(){
                     <table style="width: 800px">
                         <tr>
                             <td bgcolor="#E0DFE3" valign="top" width="500">
-                                &nbsp;<asp:DropDownList ID="ddlCaller" runat="server" AutoPostBack="True" 
-                                    Height="22px" Width="205px" onselectedindexchanged="ddlCaller_SelectedIndexChanged">
+                                Caller&nbsp;<asp:DropDownList ID="ddlCaller" runat="server" AutoPostBack="True" 
+                                    Height="22px" Width="205px">
                                     <asp:ListItem>Existing</asp:ListItem>
                                     <asp:ListItem>New</asp:ListItem>
                                 </asp:DropDownList>
@@ -133,60 +134,82 @@ function UploadFile(){
                                     ControlToValidate="txtCallerName" ErrorMessage="Name is required"></asp:RequiredFieldValidator>
                                     
                                     
+                                    <br />Name&nbsp;
                                     <asp:TextBox ID="txtCallerName" runat="server" Height="18px" Width="200px"></asp:TextBox>
+                                    <br />Address&nbsp;
                                     <asp:TextBox ID="txtCallerAddress" runat="server" Height="70px" 
                                         TextMode="MultiLine" Width="200px"></asp:TextBox>
+                                    <br />Phone&nbsp;
                                     <asp:TextBox ID="txtCallerPhone" runat="server" Height="18px" Width="200px"></asp:TextBox>
+                                    <br />Mobile&nbsp;
                                     <asp:TextBox ID="txtCallerMobile" runat="server" Height="18px" Width="200px"></asp:TextBox>
+                                    <br />Company&nbsp;
                                     <asp:TextBox ID="txtCallerCompany" runat="server" Height="18px" Width="200px"></asp:TextBox>
+                                    <br />Department&nbsp;
                                     <asp:DropDownList ID="ddlCallerDepartment" runat="server" Height="22px" 
                                         Width="205px">
                                     </asp:DropDownList>
+                                    <br />
                                     <asp:Label ID="lblMyField1" runat="server" Text="My Field1"></asp:Label>
                                     <asp:TextBox ID="txtMyField1" runat="server" Height="18px" Width="200px"></asp:TextBox>
+                                    <br />
                                     <asp:Label ID="lblMyField2" runat="server" Text="My Field2"></asp:Label>
                                     <asp:TextBox ID="txtMyField2" runat="server" Height="18px" Width="200px"></asp:TextBox>
+                                    <br />
                                     <asp:Label ID="lblMyField3" runat="server" Text="My Field3"></asp:Label>
                                     <asp:TextBox ID="txtMyField3" runat="server" Height="18px" Width="200px"></asp:TextBox>
+                                    <br />
                                     <asp:Label ID="lblMyField4" runat="server" Text="My Field4"></asp:Label>
                                     <asp:DropDownList ID="ddlMyField4" runat="server" Height="24px" Width="205px">
                                     </asp:DropDownList>
+                                    <br />
                                     <asp:Label ID="lblMyField5" runat="server" Text="My Field5"></asp:Label>
                                     <asp:DropDownList ID="ddlMyField5" runat="server" Height="24px" Width="205px">
                                     </asp:DropDownList>
+                                    <br />
                                     <asp:Label ID="lblMyField6" runat="server" Text="My Field6"></asp:Label>
                                     <asp:DropDownList ID="ddlMyField6" runat="server" Height="24px" Width="205px">
                                     </asp:DropDownList>
+                                    <br />
                                     <asp:Label ID="lblMyField7" runat="server" Text="My Field7"></asp:Label>
                                     <asp:TextBox ID="txtMyField7" runat="server" Height="18px" Width="200px"></asp:TextBox>
+                                    <br />
                                     <asp:Label ID="lblMyField8" runat="server" Text="My Field8"></asp:Label>
                                     <asp:TextBox ID="txtMyField8" runat="server" Height="18px" Width="200px"></asp:TextBox>
+                                    <br />
                                     <asp:Label ID="lblMyField9" runat="server" Text="My Field9"></asp:Label>
                                     <asp:TextBox ID="txtMyField9" runat="server" Height="18px" Width="200px"></asp:TextBox>
+                                    <br />
                                     <asp:Label ID="lblMyField10" runat="server" Text="My Field10"></asp:Label>
                                     <asp:TextBox ID="txtMyField10" runat="server" Height="18px" Width="200px"></asp:TextBox>
+                                    <br /><br />Asset&nbsp;
                                     <asp:DropDownList ID="ddlAsset" runat="server" AutoPostBack="True" 
-                                        Height="22px" Width="205px" onselectedindexchanged="ddlAsset_SelectedIndexChanged">
+                                        Height="22px" Width="205px">
                                         <asp:ListItem>Existing</asp:ListItem>
                                         <asp:ListItem>New</asp:ListItem>
                                     </asp:DropDownList>
+                                    <br />
                                     <asp:Label ID="lblAssetNameExisting" runat="server" Text="Asset Name"></asp:Label>
                                     <asp:DropDownList ID="ddlAssetName" runat="server" Height="24px" Width="205px" 
-                                        AutoPostBack="True" 
-                                        onselectedindexchanged="ddlAssetName_SelectedIndexChanged">
+                                        AutoPostBack="True" >
                                     </asp:DropDownList>
+                                    <br />
                                     <asp:Label ID="lblAssetNameNew" runat="server" Text="Asset Name"></asp:Label>
                                     <asp:TextBox ID="txtAssetName" runat="server" Height="18px" Width="200px"></asp:TextBox>
+                                    <br />
                                     <asp:Label ID="lblAssetField2" runat="server" Text="Asset Field2"></asp:Label>
                                     <asp:DropDownList ID="ddlAssetField2" runat="server" Height="24px" Width="205px" 
                                         AppendDataBoundItems="True">
                                     </asp:DropDownList>
+                                    <br />
                                     <asp:Label ID="lblAssetField3" runat="server" Text="Asset Field3"></asp:Label>
                                     <asp:DropDownList ID="ddlAssetField3" runat="server" Height="24px" Width="205px" 
                                         AppendDataBoundItems="True">
                                     </asp:DropDownList>
+                                    <br />
                                     <asp:Label ID="lblAssetField4" runat="server" Text="Asset Field4"></asp:Label>
                                     <asp:TextBox ID="txtAssetField4" runat="server" Height="18px" Width="200px"></asp:TextBox>
+                                    <br />
                                     <asp:Label ID="lblAssetField5" runat="server" Text="Asset Field5"></asp:Label>
                                     <asp:TextBox ID="txtAssetField5" runat="server" Height="18px" Width="200px"></asp:TextBox>
                                     <table width="100%" id="tableTechnicians" runat="server" align="left">
@@ -252,7 +275,6 @@ function UploadFile(){
                                         </td>
                                         <td>
                                             <asp:DropDownList ID="ddlProblemCategory" runat="server" Height="22px" 
-                                                onselectedindexchanged="ddlProblemCategory_SelectedIndexChanged" 
                                                 AutoPostBack="True" Width="240px">
                                             </asp:DropDownList>
                                         </td>
@@ -330,13 +352,30 @@ function UploadFile(){
                                         </td>
                                     </tr>
                                 </table>
+                                <br /><b>Attachments</b><br />
                                 <asp:TextBox ID="TextBox1" runat="server" BackColor="#FFFFCC" 
                                     BorderStyle="Groove" Height="54px" Width="485px" Wrap="False"></asp:TextBox>
                                                         <asp:HiddenField ID="HiddenField1" runat="server" />
-                                <uc:Footer ID="Footer" runat="server" />
                         </td>
                     </tr>
-            </ContentTemplate></asp:UpdatePanel>
         </table>
+            </ContentTemplate></asp:UpdatePanel>
+        <%-- Upload frame outside the panel: fileuploader.aspx saves the file into Temp\ and calls photoUploadComplete. --%>
+        <iframe id="uploadFrame" src="fileuploader.aspx" frameborder="0" scrolling="no"
+            style="width: 500px; height: 30px" onload="initUploadFrame(this)"></iframe>
+        <script type="text/javascript">
+        function initUploadFrame(frame) {
+            var doc = frame.contentWindow.document;
+            var btn = doc.getElementById('btnUpload');
+            if (btn && !btn.onclick) btn.onclick = function () { doc.forms[0].submit(); return false; };
+        }
+        function photoUploadComplete(name, isError) {
+            if (isError) { alert('Upload failed: ' + name); return; }
+            var list = document.getElementById('HiddenField1');
+            list.value = list.value + name + '\r\n';
+            document.getElementById('TextBox1').value = list.value.replace(/\r\n$/, '').replace(/\r\n/g, '; ');
+        }
+        </script>
+        <uf:footer ID="Footer" runat="server" />
 	</form>	
  </body>

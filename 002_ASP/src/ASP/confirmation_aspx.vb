@@ -87,7 +87,6 @@ Namespace ASP
             ctlTimer.Interval = 10000
             Dim parser As System.Web.UI.IParserAccessor = ctlTimer
             parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "        "))
-            AddHandler ctlTimer.Tick, AddressOf TimerConfirmation_Tick
             Return ctlTimer
         End Function
 
