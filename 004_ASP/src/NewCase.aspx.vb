@@ -114,7 +114,7 @@ Partial Public Class _NewCase
         End Select
     End Function
 
-    Protected Sub ddlProblemCategory_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlProblemCategory.SelectedIndexChanged, ddlSLA.SelectedIndexChanged
+    Protected Sub ddlProblemCategory_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ddlProblemCategory.SelectedIndexChanged
         ddlProblemCategory.Enabled = True
         fillProblemType(ddlProblemCategory.SelectedItem.Text)
     End Sub

@@ -79,8 +79,8 @@ function UploadFile(){
 		    <asp:ScriptManager ID="ScriptManager1" runat="server">
 		    </asp:ScriptManager>
 		    
-                        <asp:UpdatePanel ID="UpdatePanel1" runat="server">
-            <ContentTemplate>
+                        <%-- No UpdatePanel, and no runat="server" on the tables round the technician list: Mono indents the
+                             content of a text area inside them with tabs, which a browser sends back (one more each postback). --%>
                     <table cellpadding="4" style="width: 800px" cellspacing="0">
                         <tr>
                             <td width="800" valign="top" colspan="2">
@@ -212,7 +212,7 @@ function UploadFile(){
                                     <br />
                                     <asp:Label ID="lblAssetField5" runat="server" Text="Asset Field5"></asp:Label>
                                     <asp:TextBox ID="txtAssetField5" runat="server" Height="18px" Width="200px"></asp:TextBox>
-                                    <table width="100%" id="tableTechnicians" runat="server" align="left">
+                                    <table width="100%" id="tableTechnicians" align="left">
                                         <tr>
                                             <td width="95px">
                                                 Origin&nbsp;</td>
@@ -237,7 +237,7 @@ function UploadFile(){
                                         </tr>
                                         <tr>
                                             <td colspan="2">
-                                                <table width="100%" id="tableTechniciansMultiple" runat="server">
+                                                <table width="100%" id="tableTechniciansMultiple">
                                                     <tr>
                                                         <td colspan="2" style="width: 100%" width="70%">
                                                             Technicians assigned to this case</td>
@@ -359,8 +359,7 @@ function UploadFile(){
                         </td>
                     </tr>
         </table>
-            </ContentTemplate></asp:UpdatePanel>
-        <%-- Upload frame outside the panel: fileuploader.aspx saves the file into Temp\ and calls photoUploadComplete. --%>
+        <%-- Upload frame: fileuploader.aspx saves the file into Temp\ and calls photoUploadComplete. --%>
         <iframe id="uploadFrame" src="fileuploader.aspx" frameborder="0" scrolling="no"
             style="width: 500px; height: 30px" onload="initUploadFrame(this)"></iframe>
         <script type="text/javascript">

@@ -54,6 +54,13 @@ Public Class TechnicianNewCaseTests
         End Using
     End Function
 
+    ' DueDateInterval in the site's web.config is 3 days.
+    Private Shared ReadOnly Property Due As Date
+        Get
+            Return Date.Today.AddDays(3)
+        End Get
+    End Property
+
     <Fact>
     Public Sub OpensWithListsCaptionsAndDueDate()
         Dim page = NewCasePage().Html
@@ -69,7 +76,7 @@ Public Class TechnicianNewCaseTests
         Next
         ' The calendar marks the selected day; its postback argument counts days from 2000-01-01.
         Dim day = Regex.Match(page, "FF3300[^>]*><a href=""javascript:__doPostBack\('calDueDate','(\d+)'\)").Groups(1).Value
-        Assert.Equal(Date.Today.AddDays(3), New Date(2000, 1, 1).AddDays(CInt(day)))
+        Assert.Equal(Due, New Date(2000, 1, 1).AddDays(CInt(day)))
     End Sub
 
     <Fact>
@@ -81,7 +88,7 @@ Public Class TechnicianNewCaseTests
         PostEvent(b, "ddlCaller", "ddlCaller=Existing")
         Assert.DoesNotContain("id=""txtCallerEmail""", b.Html)
         PostEvent(b, "ddlCallerEmail", "ddlCallerEmail=bob.green@example.com")
-        Assert.Equal({"Bob Green", "2 Mill Lane", "0100 100002", "0700 100002", "Example Ltd"},
+        Assert.Equal({"Bob Green", "2 Market Street, Springfield", "555-0102", "555-0202", "Example Ltd"},
                      {Value(b, "txtCallerName"), Value(b, "txtCallerAddress"), Value(b, "txtCallerPhone"), Value(b, "txtCallerMobile"), Value(b, "txtCallerCompany")})
         Assert.Contains("*Accounts", Options(b.Html, "ddlCallerDepartment"))
     End Sub
@@ -132,13 +139,13 @@ Public Class TechnicianNewCaseTests
         Try
             ' What "Add +" leaves in the technician list: each name and a CRLF.
             PostEvent(b, "", "btnSubmit=Submit", "txtSubject=" & subject, "oEdit1=Jams on every page", "ddlProblemType=Printer",
-                   "ddlOrigin=Phone", "ddlSLA=Standard", "ddlPriority=High", "txtMyField1=R-1", "ddlMyField4=Yes", "ddlMyField6=Q2",
+                   "ddlOrigin=Phone", "ddlSLA=Standard", "txtMyField1=R-1", "ddlMyField4=Yes", "ddlMyField6=Q2",
                    "txtTechnicianList=john.smith@helpdesk.local" & vbCrLf & "mary.jones@helpdesk.local" & vbCrLf,
                    "HiddenField1=" & attachment & vbCrLf & "missing.txt" & vbCrLf)
             Assert.EndsWith("/confirmation.aspx", b.Url.AbsolutePath)
             Assert.Contains("Please wait", b.Html)
             For Each f In Directory.GetFiles(SiteTemp(), "SupportRequest_*.xml")
-                If File.ReadAllText(f).Contains(subject) Then request = File.ReadAllText(f)
+                If File.ReadAllText(f).Contains(subject) Then request = Regex.Replace(File.ReadAllText(f), ">\s+<", "><")
             Next
         Finally
             Browser.PauseBackend(False)
@@ -146,7 +153,8 @@ Public Class TechnicianNewCaseTests
         For Each part In {"<Operation>SCO_NEWCASE</Operation><Parameter1>john.smith@helpdesk.local</Parameter1>", "<Origin>Phone</Origin>",
                           "<ProblemCategory>Hardware</ProblemCategory><ProblemType>Printer</ProblemType><AssetName>LAPTOP-001</AssetName><AssetField2>Dell</AssetField2>",
                           "<CallerName>Carol White</CallerName><CallerEmail>carol.white@example.com</CallerEmail>", "<CallerDepartment>IT</CallerDepartment>",
-                          "<MyField1>R-1</MyField1>", "<MyField4>Yes</MyField4>", "<MyField6>Q2</MyField6>", "<SLA>Standard</SLA>",
+                          "<MyField1>R-1</MyField1>", "<MyField4>Yes</MyField4>", "<MyField6>Q2</MyField6>", "<SLA>Standard</SLA><DueDateSLA>True</DueDateSLA>",
+                          "<DueDate>" & Due.Year & vbTab & Due.Month & vbTab & Due.Day & vbTab & "0" & vbTab & "0</DueDate>",
                           "<Technicians>john.smith@helpdesk.local/mary.jones@helpdesk.local/</Technicians>",
                           "<Description>Jams on every page</Description><Attachments>" & attachment & "</Attachments>"}
             Assert.Contains(part, request)
@@ -164,10 +172,17 @@ Public Class TechnicianNewCaseTests
         Try
             PostEvent(b, "", "btnSubmit=Submit", "txtSubject=Unanswered", "oEdit1=No back end")
             Assert.Contains("Please wait", b.Html)
-            Assert.Contains("did not answer in time", b.TickUntil("TimerConfirmation", "did not answer in time"))
+            ' Thirteen 10 s ticks wait (120 s), the fourteenth gives up: each tick counts once.
+            Assert.DoesNotContain("did not answer in time", b.TickUntil("TimerConfirmation", "did not answer in time", 13))
+            Assert.Contains("did not answer in time", b.PostEvent("TimerConfirmation"))
         Finally
             Browser.PauseBackend(False)
         End Try
+        ' Let the back end answer this request before another test asks for a confirmation.
+        For i = 1 To 20
+            If Directory.GetFiles(SiteTemp(), "SupportRequest_*.xml").Length = 0 Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
     End Sub
 
     <Fact>
