@@ -69,7 +69,7 @@ Public Class Browser
         For Each input As Match In Regex.Matches(Html, "<input[^>]*>", RegexOptions.IgnoreCase)
             Dim name = Attribute(input.Value, "name"), type = Attribute(input.Value, "type").ToLower()
             If name = "" OrElse input.Value.Contains("disabled=""disabled""") Then Continue For
-            If type = "submit" OrElse type = "button" OrElse type = "image" OrElse type = "file" Then Continue For
+            If {"submit", "button", "reset", "image", "file"}.Contains(type) Then Continue For
             If (type = "checkbox" OrElse type = "radio") AndAlso Not input.Value.Contains("checked=""checked""") Then Continue For
             values(name) = If(type = "checkbox" AndAlso Attribute(input.Value, "value") = "", "on", Attribute(input.Value, "value"))
         Next

@@ -20,13 +20,6 @@ Public Class TechnicianNewCaseTests
             Select(Function(o) If(o.Groups(1).Value.Contains("selected"), "*", "") & HttpUtility.HtmlDecode(o.Groups(2).Value)).ToArray()
     End Function
 
-    ''' <summary>Browser.FormFields also sends the page's reset ("Clear") button, which a browser never does (Mono then blanks
-    ''' every text on the page): drop it, then post as Browser.PostEvent does.</summary>
-    Private Shared Function PostEvent(b As Browser, target As String, ParamArray fields As String()) As String
-        b.Html = Regex.Replace(b.Html, "<input[^>]*type=""reset""[^>]*>", "")
-        Return b.PostEvent(target, fields)
-    End Function
-
     Private Shared Function Value(b As Browser, name As String) As String
         Dim v As String = Nothing
         Return If(b.FormFields().TryGetValue(name, v), v, Nothing)
@@ -82,12 +75,12 @@ Public Class TechnicianNewCaseTests
     <Fact>
     Public Sub CallerExistingOrNewAndExistingCallerFillsDetails()
         Dim b = NewCasePage()
-        PostEvent(b, "ddlCaller", "ddlCaller=New")
+        b.PostEvent("ddlCaller", "ddlCaller=New")
         Assert.Contains("id=""txtCallerEmail""", b.Html)
         Assert.Null(Options(b.Html, "ddlCallerEmail"))
-        PostEvent(b, "ddlCaller", "ddlCaller=Existing")
+        b.PostEvent("ddlCaller", "ddlCaller=Existing")
         Assert.DoesNotContain("id=""txtCallerEmail""", b.Html)
-        PostEvent(b, "ddlCallerEmail", "ddlCallerEmail=bob.green@example.com")
+        b.PostEvent("ddlCallerEmail", "ddlCallerEmail=bob.green@example.com")
         Assert.Equal({"Bob Green", "2 Market Street, Springfield", "555-0102", "555-0202", "Example Ltd"},
                      {Value(b, "txtCallerName"), Value(b, "txtCallerAddress"), Value(b, "txtCallerPhone"), Value(b, "txtCallerMobile"), Value(b, "txtCallerCompany")})
         Assert.Contains("*Accounts", Options(b.Html, "ddlCallerDepartment"))
@@ -96,14 +89,14 @@ Public Class TechnicianNewCaseTests
     <Fact>
     Public Sub AssetExistingOrNewAndExistingAssetFillsFields()
         Dim b = NewCasePage()
-        PostEvent(b, "ddlCallerEmail", "ddlCallerEmail=bob.green@example.com")
-        PostEvent(b, "ddlAsset", "ddlAsset=New")
+        b.PostEvent("ddlCallerEmail", "ddlCallerEmail=bob.green@example.com")
+        b.PostEvent("ddlAsset", "ddlAsset=New")
         Assert.Contains("id=""txtAssetName""", b.Html)
         Assert.Null(Options(b.Html, "ddlAssetName"))
         Assert.Equal("Bob Green", Value(b, "txtCallerName"))  ' the asset list leaves the caller alone
-        PostEvent(b, "ddlAsset", "ddlAsset=Existing")
+        b.PostEvent("ddlAsset", "ddlAsset=Existing")
         Assert.DoesNotContain("id=""txtAssetName""", b.Html)
-        PostEvent(b, "ddlAssetName", "ddlAssetName=PRINTER-002")
+        b.PostEvent("ddlAssetName", "ddlAssetName=PRINTER-002")
         Assert.Contains("*HP", Options(b.Html, "ddlAssetField2"))
         Assert.Contains("*Warehouse", Options(b.Html, "ddlAssetField3"))
         Assert.Equal({"SN-2002", "2022"}, {Value(b, "txtAssetField4"), Value(b, "txtAssetField5")})
@@ -112,7 +105,7 @@ Public Class TechnicianNewCaseTests
     <Fact>
     Public Sub CategoryFillsItsProblemTypes()
         Dim b = NewCasePage()
-        PostEvent(b, "ddlProblemCategory", "ddlProblemCategory=Network")
+        b.PostEvent("ddlProblemCategory", "ddlProblemCategory=Network")
         Assert.Equal({"--Choose--", "VPN", "Wi-Fi"}, Options(b.Html, "ddlProblemType"))
         Assert.DoesNotContain("disabled", Regex.Match(b.Html, "<select[^>]*id=""ddlProblemType""[^>]*>").Value)
     End Sub
@@ -120,8 +113,8 @@ Public Class TechnicianNewCaseTests
     <Fact>
     Public Sub SubjectAndDescriptionAreRequired()
         Dim b = NewCasePage()
-        Assert.Contains("Subject is required!", PostEvent(b, "", "btnSubmit=Submit", "txtSubject= ", "oEdit1=Text"))
-        Assert.Contains("Description field is required!", PostEvent(b, "", "btnSubmit=Submit", "txtSubject=Printer jam", "oEdit1="))
+        Assert.Contains("Subject is required!", b.PostEvent("", "btnSubmit=Submit", "txtSubject= ", "oEdit1=Text"))
+        Assert.Contains("Description field is required!", b.PostEvent("", "btnSubmit=Submit", "txtSubject=Printer jam", "oEdit1="))
         Assert.EndsWith("/newcase.aspx", b.Url.AbsolutePath)
     End Sub
 
@@ -131,14 +124,14 @@ Public Class TechnicianNewCaseTests
         Assert.Contains("photoUploadComplete('" & attachment & "', false)", Upload(attachment, "log"))
         Dim subject = "Paper jam " & attachment
         Dim b = NewCasePage()
-        PostEvent(b, "ddlProblemCategory", "ddlProblemCategory=Hardware")
-        PostEvent(b, "ddlCallerEmail", "ddlCallerEmail=carol.white@example.com")
-        PostEvent(b, "ddlAssetName", "ddlAssetName=LAPTOP-001")
+        b.PostEvent("ddlProblemCategory", "ddlProblemCategory=Hardware")
+        b.PostEvent("ddlCallerEmail", "ddlCallerEmail=carol.white@example.com")
+        b.PostEvent("ddlAssetName", "ddlAssetName=LAPTOP-001")
         Dim request As String = Nothing
         Browser.PauseBackend()
         Try
             ' What "Add +" leaves in the technician list: each name and a CRLF.
-            PostEvent(b, "", "btnSubmit=Submit", "txtSubject=" & subject, "oEdit1=Jams on every page", "ddlProblemType=Printer",
+            b.PostEvent("", "btnSubmit=Submit", "txtSubject=" & subject, "oEdit1=Jams on every page", "ddlProblemType=Printer",
                    "ddlOrigin=Phone", "ddlSLA=Standard", "txtMyField1=R-1", "ddlMyField4=Yes", "ddlMyField6=Q2",
                    "txtTechnicianList=john.smith@helpdesk.local" & vbCrLf & "mary.jones@helpdesk.local" & vbCrLf,
                    "HiddenField1=" & attachment & vbCrLf & "missing.txt" & vbCrLf)
@@ -170,7 +163,7 @@ Public Class TechnicianNewCaseTests
         Dim b = NewCasePage()
         Browser.PauseBackend()
         Try
-            PostEvent(b, "", "btnSubmit=Submit", "txtSubject=Unanswered", "oEdit1=No back end")
+            b.PostEvent("", "btnSubmit=Submit", "txtSubject=Unanswered", "oEdit1=No back end")
             Assert.Contains("Please wait", b.Html)
             ' Thirteen 10 s ticks wait (120 s), the fourteenth gives up: each tick counts once.
             Assert.DoesNotContain("did not answer in time", b.TickUntil("TimerConfirmation", "did not answer in time", 13))
