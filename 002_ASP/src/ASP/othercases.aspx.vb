@@ -44,6 +44,13 @@ Namespace ASP
             Server.ScriptTimeout = 30000000
         End Sub
 
+        ' Page_Load and Page_Unload are bound through Handles, so automatic Page_ binding stays off.
+        Protected Overrides ReadOnly Property SupportAutoEvents() As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
         <DebuggerNonUserCode()>
         Private Function __BuildControlScriptManager1() As ScriptManager
             Dim __ctrl As ScriptManager = New ScriptManager()
@@ -63,7 +70,6 @@ Namespace ASP
             __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            "))
             ' Each tick posts back and runs TimerListAllMyCases_Tick. Only the trigger on
             ' UpdatePanelMyCases keeps that postback partial rather than a full page reload.
-            AddHandler __ctrl.Tick, AddressOf Me.TimerListAllMyCases_Tick
             Return __ctrl
         End Function
 
