@@ -94,12 +94,16 @@ Partial Class _MyCases
             Next i
 
             lblDateList.Text = "This case list is extracted on <b>" & GetDateStampOfFile(strFile) & "</b>"
+            lblDateList.Visible = True
 
             'List with content, display it
             If mytNode.ChildNodes.Count > 0 Then
                 ' The root text holds no ticket id, so selecting it gives no link.
                 mytNode.Value = ""
                 mytNode.ImageUrl = "images/openFolder.gif"
+                ' Mono's TreeView applies ExpandDepth only on the first request, so a list that
+                ' arrives on a postback would show collapsed.
+                mytNode.Expanded = True
                 tvMyCases.Nodes.Add(mytNode)
                 'Enable refresh button
                 cmdRefreshMyCases.Enabled = True
@@ -319,6 +323,16 @@ Partial Class _MyCases
         xmlDoc = Nothing
         xmlRoot = Nothing
         xmlNode = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' Mono's Timer sends no new state in an async postback, so a timer enabled or disabled there
+    ''' would keep its old state in the browser; the client timer takes it from this data item.
+    ''' </summary>
+    Protected Sub Page_PreRender(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.PreRender
+        If ScriptManager1.IsInAsyncPostBack Then
+            ScriptManager1.RegisterDataItem(TimerListAllMyCases, "[" & LCase(CStr(TimerListAllMyCases.Enabled)) & "," & TimerListAllMyCases.Interval & "]", True)
+        End If
     End Sub
 
     ''' <summary>

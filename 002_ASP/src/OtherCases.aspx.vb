@@ -141,6 +141,9 @@ Public Class _OtherCases
                 ' The folder node has no bracketed ID in its text, so selecting it builds no link.
                 tnFolder.Value = ""
                 tnFolder.ImageUrl = "images/openFolder.gif"
+                ' Mono's TreeView applies ExpandDepth only on the first request, so a list that
+                ' arrives on a postback would show collapsed.
+                tnFolder.Expanded = True
                 tvMyCases.Nodes.Add(tnFolder)
             Else
                 ProgressMyCases("No cases found that matches your search!", False)
@@ -369,6 +372,16 @@ Public Class _OtherCases
             hlOpenCase.Target = "_blank"
             hlOpenCase.Text = "Open Case #" & strCaseID
             hlOpenCase.NavigateUrl = "loadcase.aspx?id=" & strCaseID & "&entryid=" & tvMyCases.SelectedNode.Value
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Mono's Timer sends no new state in an async postback, so a timer enabled or disabled there
+    ''' would keep its old state in the browser; the client timer takes it from this data item.
+    ''' </summary>
+    Protected Sub Page_PreRender(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.PreRender
+        If ScriptManager1.IsInAsyncPostBack Then
+            ScriptManager1.RegisterDataItem(TimerListAllMyCases, "[" & LCase(CStr(TimerListAllMyCases.Enabled)) & "," & TimerListAllMyCases.Interval & "]", True)
         End If
     End Sub
 
