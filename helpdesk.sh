@@ -14,7 +14,7 @@ TECH=${HELPDESK_PORT:-8081}; CUST=$((TECH + 1))
 export MONO_IOMAP=all
 
 build() {
-  dotnet build Helpdesk.slnx -nologo -v q
+  dotnet build Helpdesk.slnx -nologo -v q -clp:ErrorsOnly
 }
 
 layout() {
@@ -40,9 +40,9 @@ http {
   client_body_temp_path $RUN/nginx-body;
   fastcgi_temp_path $RUN/nginx-fastcgi;
   client_max_body_size 20m;
-  server { listen 127.0.0.1:$TECH; root $RUN/technician; index default.aspx;
+  server { listen 127.0.0.1:$TECH; root $RUN/technician; location = / { rewrite ^ /default.aspx last; }
     location / { include /etc/nginx/fastcgi_params; fastcgi_param PATH_INFO ""; fastcgi_param SCRIPT_FILENAME \$document_root\$fastcgi_script_name; fastcgi_pass 127.0.0.1:$((TECH + 1000)); } }
-  server { listen 127.0.0.1:$CUST; root $RUN/customer; index default.aspx;
+  server { listen 127.0.0.1:$CUST; root $RUN/customer; location = / { rewrite ^ /default.aspx last; }
     location / { include /etc/nginx/fastcgi_params; fastcgi_param PATH_INFO ""; fastcgi_param SCRIPT_FILENAME \$document_root\$fastcgi_script_name; fastcgi_pass 127.0.0.1:$((CUST + 1000)); } }
 }
 CONF
@@ -66,6 +66,7 @@ start() {
     echo $! > "$RUN/fastcgi-$name.pid"
   done
   if [ -f stubs/Backend/bin/Debug/Backend.exe ]; then
+    rm -rf "$RUN/store"
     mono stubs/Backend/bin/Debug/Backend.exe "$RUN/store" technician="$RUN/technician/Temp" customer="$RUN/customer/Temp" > "$RUN/backend.log" 2>&1 &
     echo $! > "$RUN/backend.pid"
   fi
@@ -84,11 +85,12 @@ case "${1:-start}" in
   stop) stop ;;
   test)
     build
+    trap stop EXIT
     start
     if [ -z "$DISPLAY" ]; then Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 & xvfb=$!; export DISPLAY=:99; fi
     status=0
     dotnet test Helpdesk.slnx --no-build -nologo || status=$?
-    [ -n "$xvfb" ] && kill $xvfb
+    [ -n "$xvfb" ] && kill $xvfb 2>/dev/null || true
     stop
     exit $status ;;
   *) echo "usage: bash helpdesk.sh build|start|stop|test"; exit 2 ;;
