@@ -72,6 +72,8 @@ Partial Class _CaseStatus
                 Else
                     ProgressStatus("")
                     spanTimeOutCase.Visible = True
+                    ' The time-out message sits in the progress table, which ProgressStatus("") hides.
+                    tableProgress.Visible = True
                     lblTimeOut.Text = "0"
                     TimerStatus.Enabled = False
                     tableStatusSearch.Visible = True

@@ -131,7 +131,7 @@ Public Class CustomerRequestTests
         b.Open("CaseStatus.aspx")
         Assert.Contains("Please wait... your query is being processed...", b.Post("txtEmail=alice.brown@example.com", "txtCaseID=1001", "btnSubmit=Submit"))
         Dim page = b.TickUntil("TimerStatus", "Case Status Retrieved!")
-        For Each item In {"Result Summary: 1001", ">Printer on the second floor jams<", ">Alice Brown<", ">john.smith@helpdesk.local<", ">Ongoing<", """enabled"":false"}
+        For Each item In {"id=""lblCaseNumber"">1001<", ">Printer on the second floor jams<", ">Alice Brown<", ">john.smith@helpdesk.local<", ">Ongoing<", """enabled"":false"}
             Assert.Contains(item, page)
         Next
         b.Post("txtEmail=nobody@example.com", "txtCaseID=1001", "btnSubmit=Submit")
