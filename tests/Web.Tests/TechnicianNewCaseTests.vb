@@ -155,7 +155,8 @@ Public Class TechnicianNewCaseTests
         Dim page = b.TickUntil("TimerConfirmation", "Case Number Alloted")
         Dim number = Regex.Match(page, "Case Number Alloted : <font size='2'><b>([^<]+)<").Groups(1).Value
         Assert.NotEqual("", number)
-        Assert.Contains(number, b.Open("mycases.aspx"))
+        b.Open("mycases.aspx")
+        Assert.Contains("[HD-" & number & "]", b.TickUntil("TimerListAllMyCases", "[HD-" & number & "]"))
     End Sub
 
     <Fact>
