@@ -9,6 +9,7 @@ Imports System.Web.UI.WebControls
 
 Public Class _LoadMyCase
     Inherits System.Web.UI.Page
+    Implements System.Web.SessionState.IRequiresSessionState
 
     Protected WithEvents ScriptManager1 As Global.System.Web.UI.ScriptManager
     Protected WithEvents TimerLoadCase As Global.System.Web.UI.Timer

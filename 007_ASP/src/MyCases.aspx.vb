@@ -8,6 +8,7 @@ Imports System.Web.UI.WebControls
 
 Partial Class _MyCases
     Inherits System.Web.UI.Page
+    Implements System.Web.SessionState.IRequiresSessionState
 
     '*******************************************************************************************************************************
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -97,6 +98,7 @@ Partial Class _MyCases
             Next
 
             lblDateList.Text = "This case list is extracted on <b>" & GetDateStampOfFile(strFile) & "</b>"
+            lblDateList.Visible = True
 
             If lnd_ParentNode.ChildNodes.Count > 0 Then
                 lnd_ParentNode.Value = ""

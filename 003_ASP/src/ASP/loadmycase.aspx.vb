@@ -6,8 +6,8 @@ Namespace ASP
 
     ''' <summary>
     ''' This is the page class served for ~/loadmycase.aspx. It builds the control tree and assigns
-    ''' the control fields. The fields and the handlers it wires, TimerLoadCase_Tick and
-    ''' btnSubmit_Click, come from _LoadMyCase, so page behaviour lives there.
+    ''' the control fields. The fields and the handlers, TimerLoadCase_Tick and btnSubmit_Click
+    ''' (bound there by Handles), come from _LoadMyCase, so page behaviour lives there.
     ''' </summary>
     <System.Runtime.CompilerServices.CompilerGlobalScope()>
     Public Class loadmycase_aspx
@@ -56,6 +56,16 @@ Namespace ASP
         End Sub
 
         ''' <summary>
+        ''' Page_Load, Page_Unload and the handlers of the timer and the buttons are bound by Handles
+        ''' in _LoadMyCase, so binding by name stays off; both would run them twice.
+        ''' </summary>
+        Protected Overrides ReadOnly Property SupportAutoEvents() As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        ''' <summary>
         ''' This builds the script manager that the timer and the update panel depend on. There must
         ''' be exactly one on the page.
         ''' </summary>
@@ -83,9 +93,6 @@ Namespace ASP
             ctrl.Interval = 7000
             Dim parser As IParserAccessor = ctrl
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                "))
-            ' TimerLoadCase_Tick is inherited from _LoadMyCase. Removing this line stops the
-            ' server handler but not the postbacks, because the timer keeps firing on the client.
-            AddHandler ctrl.Tick, AddressOf Me.TimerLoadCase_Tick
             Return ctrl
         End Function
 
@@ -377,9 +384,6 @@ Namespace ASP
             ctrl.Height = New Unit(24, UnitType.Pixel)
             ctrl.Text = "Escalate Case"
             ctrl.Width = New Unit(100, UnitType.Pixel)
-            ' Without this line the button still posts back, but nothing on the server reacts to
-            ' the click.
-            AddHandler ctrl.Click, AddressOf Me.btnSubmit_Click
             Return ctrl
         End Function
 

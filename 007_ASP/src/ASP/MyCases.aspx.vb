@@ -38,6 +38,14 @@ Namespace ASP
             Server.ScriptTimeout = 30000000
         End Sub
 
+        ' Page_Load, Page_Unload and the timer's Tick are bound by Handles in _MyCases, so binding
+        ' by name stays off; both would run them twice.
+        Protected Overrides ReadOnly Property SupportAutoEvents() As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
         <DebuggerNonUserCode()>
         Private Function __BuildControlScriptManager1() As ScriptManager
             Dim ctrl As ScriptManager = New ScriptManager()
@@ -57,7 +65,6 @@ Namespace ASP
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                "))
             ' The timer sits outside the update panel. Its Tick reaches the panel only through the
             ' async trigger added in __BuildControl__control6.
-            AddHandler ctrl.Tick, AddressOf Me.TimerListAllMyCases_Tick
             Return ctrl
         End Function
 

@@ -26,6 +26,14 @@ Public Class loadmyemail_aspx
         Server.ScriptTimeout = 30000000
     End Sub
 
+    ' Page_Load, Page_Unload and the timer's Tick are bound by Handles in _LoadMyEmail, so binding
+    ' by name stays off; both would run them twice.
+    Protected Overrides ReadOnly Property SupportAutoEvents() As Boolean
+        Get
+            Return False
+        End Get
+    End Property
+
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlScriptManager1() As Global.System.Web.UI.ScriptManager
         Dim ctrl As Global.System.Web.UI.ScriptManager = New Global.System.Web.UI.ScriptManager()
@@ -42,7 +50,6 @@ Public Class loadmyemail_aspx
         ctrl.Interval = 7000
         Dim parser As Global.System.Web.UI.IParserAccessor = ctrl
         parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "            "))
-        AddHandler ctrl.Tick, AddressOf TimerLoadCase_Tick
         Return ctrl
     End Function
 
