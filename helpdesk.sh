@@ -66,6 +66,7 @@ start() {
     echo $! > "$RUN/fastcgi-$name.pid"
   done
   if [ -f stubs/Backend/bin/Debug/Backend.exe ]; then
+    rm -rf "$RUN/store"
     mono stubs/Backend/bin/Debug/Backend.exe "$RUN/store" technician="$RUN/technician/Temp" customer="$RUN/customer/Temp" > "$RUN/backend.log" 2>&1 &
     echo $! > "$RUN/backend.pid"
   fi
@@ -84,6 +85,7 @@ case "${1:-start}" in
   stop) stop ;;
   test)
     build
+    trap stop EXIT
     start
     if [ -z "$DISPLAY" ]; then Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 & xvfb=$!; export DISPLAY=:99; fi
     status=0
