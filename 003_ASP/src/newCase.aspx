@@ -291,6 +291,12 @@
                             list.value = list.value + name + '\r\n';
                             document.getElementById('TextBox1').value = list.value.replace(/\r\n$/, '').replace(/\r\n/g, '; ');
                         }
+                        // The page draws HiddenField1 again after each postback, and the browser then keeps LF alone
+                        // for its line breaks; the page splits the list at CRLF, so put CRLF back each time.
+                        Sys.WebForms.PageRequestManager.getInstance().add_pageLoaded(function () {
+                            var list = document.getElementById('HiddenField1');
+                            list.value = list.value.replace(/\r?\n/g, '\r\n');
+                        });
                         </script>
                         <br />Attached files:<br />
                        <asp:TextBox ID="TextBox1" runat="server" Height="36px" Width="476px" 

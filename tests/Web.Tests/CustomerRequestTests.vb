@@ -42,6 +42,13 @@ Public Class CustomerRequestTests
         Next
     End Sub
 
+    ''' <summary>The upload frame and the script that lists what it uploaded in HiddenField1 (CRLF after each name) and TextBox1.</summary>
+    Private Shared Sub AssertUploadFrame(page As String)
+        Assert.Contains("<iframe id=""frameUpload"" src=""fileuploader.aspx""", page)
+        Assert.Contains("list.value = list.value + name + '\r\n';", page)
+        Assert.Contains("document.getElementById('TextBox1').value =", page)
+    End Sub
+
     <Fact>
     Public Sub SupportRequestListsFollowCategoryTypeAndAssetChoice()
         Dim b As New Browser(Browser.Customer)
@@ -68,7 +75,7 @@ Public Class CustomerRequestTests
     <Fact>
     Public Sub SupportRequestNeedsSubjectAndDescriptionThenReachesBackEnd()
         Dim b As New Browser(Browser.Customer)
-        b.Open("SupportRequest.aspx")
+        AssertUploadFrame(b.Open("SupportRequest.aspx"))
         Assert.Contains("Please specify a subject for the support request!", b.Post("txtSubject= ", "oEdit1=It jams", "btnSubmit=Submit"))
         Assert.Contains("Please describe the problem!", b.Post("txtSubject=Printer jams", "oEdit1=", "btnSubmit=Submit"))
         Dim file = "jam-" & Guid.NewGuid().ToString("N").Substring(0, 8) & ".txt", subject = "Printer jams " & file
@@ -100,7 +107,8 @@ Public Class CustomerRequestTests
         Assert.EndsWith("/login.aspx", stranger.Url.AbsolutePath)
 
         Dim b = Browser.SignedInCustomer("carol.white@example.com")
-        Assert.Contains(">carol.white@example.com<", b.Open("newCase.aspx"))
+        AssertUploadFrame(b.Open("newCase.aspx"))
+        Assert.Contains(">carol.white@example.com<", b.Html)
         Assert.Contains("Please specify a subject for the support request!", b.Post("txtSubject=", "oEdit1=Slow", "btnSubmit=Submit"))
         Dim file = "screen-" & Guid.NewGuid().ToString("N").Substring(0, 8) & ".txt", subject = "Laptop slow " & file
         Assert.Contains("photoUploadComplete('" & file & "', false)", Upload(file))
