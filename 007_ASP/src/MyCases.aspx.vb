@@ -103,6 +103,9 @@ Partial Class _MyCases
             If lnd_ParentNode.ChildNodes.Count > 0 Then
                 lnd_ParentNode.Value = ""
                 lnd_ParentNode.ImageUrl = "images/openFolder.gif"
+                ' Mono's TreeView applies ExpandDepth only on the first request, so a list that
+                ' arrives on a postback would show collapsed.
+                lnd_ParentNode.Expanded = True
                 tvMyCases.Nodes.Add(lnd_ParentNode)
                 cmdRefreshMyCases.Enabled = True
             End If

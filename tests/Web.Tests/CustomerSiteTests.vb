@@ -19,6 +19,7 @@ Public Class CustomerSiteTests
     Public Sub CustomerSignsInWithEmailAndOut()
         Dim b = Browser.SignedInCustomer("bob.green@example.com")
         Assert.EndsWith("/myCases.aspx", b.Url.AbsolutePath)
+        Assert.Contains(">bob.green@example.com<", b.Html)
         ' Signed in, the sign-in page sends the customer on to the cases.
         b.Open("login.aspx")
         Assert.EndsWith("/myCases.aspx", b.Url.AbsolutePath)
