@@ -1,5 +1,6 @@
 Partial Class _LoadCase
     Inherits System.Web.UI.Page
+    Implements System.Web.SessionState.IRequiresSessionState
     Private dicList As New ArrayList
     Private Const CHOOSE As String = "--Choose--"
     Private Const CASESOURCE As String = "Webform (Admin)"
@@ -592,7 +593,7 @@ Partial Class _LoadCase
         Dim i As Integer = 0
         Dim strFilePath As String = Server.MapPath(".") & "\Bin\" & strXMLName
         Dim item As System.Web.UI.WebControls.ListItem
-        If Not IsPostBack Then ddl.Items.Clear()
+        ddl.Items.Clear()
 
         myXML = New System.Data.DataSet
         myFile = New System.IO.FileInfo(strFilePath)
@@ -765,7 +766,7 @@ Partial Class _LoadCase
             End If
 
             objChild = .AppendChild(objXMLDoc.CreateElement("Priority"))
-            If ddlPriority.SelectedIndex > 0 Then
+            If ddlPriority.SelectedIndex >= 0 Then
                 objChild.InnerText = CStr(ddlPriority.SelectedIndex)
             End If
 
@@ -1272,7 +1273,7 @@ Partial Class _LoadCase
 
         SetSafeValue(ddlCallerEmail, GetTagValueFromXMLDocument(objXMLFile, "CallerEmail"))
         If ddlCallerEmail.SelectedIndex = 0 Then
-            txtCallerName.Text = GetTagValueFromXMLDocument(objXMLFile, "CallerEmail")
+            txtCallerEmail.Text = GetTagValueFromXMLDocument(objXMLFile, "CallerEmail")
         End If
 
         txtCallerAddress.Text = GetTagValueFromXMLDocument(objXMLFile, "CallerAddress")
