@@ -1274,6 +1274,8 @@ Partial Class _LoadCase
         SetSafeValue(ddlCallerEmail, GetTagValueFromXMLDocument(objXMLFile, "CallerEmail"))
         If ddlCallerEmail.SelectedIndex = 0 Then
             txtCallerEmail.Text = GetTagValueFromXMLDocument(objXMLFile, "CallerEmail")
+            ddlCaller.SelectedIndex = 1
+            ShowCallerFields(True)
         End If
 
         txtCallerAddress.Text = GetTagValueFromXMLDocument(objXMLFile, "CallerAddress")

@@ -488,6 +488,7 @@ Partial Public Class _LoadEmail
         strEmailAction = "reply"
         lblEmailAction.Text = strEmailAction
         EmailDisplayMode(strEmailAction)
+        txtTo.Text = txtFrom.Text
         strEmailFile = GetEmailFilePath(lblEmailEntryID.Text)
         If strEmailFile = "" Then
             Exit Sub

@@ -44,6 +44,14 @@ Public Class loademail_aspx
         Server.ScriptTimeout = 30000000
     End Sub
 
+    ' Page_Load, Page_Unload and the timer's Tick are bound through Handles in _LoadEmail, so
+    ' automatic Page_ binding stays off; having both would run them twice.
+    Protected Overrides ReadOnly Property SupportAutoEvents() As Boolean
+        Get
+            Return False
+        End Get
+    End Property
+
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlScriptManager1() As ScriptManager
         Dim ctrl As New ScriptManager()
@@ -64,9 +72,6 @@ Public Class loademail_aspx
         ctrl.Interval = 7000
         Dim parser As IParserAccessor = ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "            "))
-        ' The Tick handler is TimerLoadCase_Tick on the base class. Each tick runs a server round
-        ' trip and rebuilds the panel.
-        AddHandler ctrl.Tick, AddressOf TimerLoadCase_Tick
         Return ctrl
     End Function
 
