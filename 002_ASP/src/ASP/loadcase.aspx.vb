@@ -661,8 +661,6 @@ Namespace ASP
         ' A change to one size should be matched in the others so the data column stays even.
         ctrl.Height = New Unit(22.0R, UnitType.Pixel)
         ctrl.Width = New Unit(205.0R, UnitType.Pixel)
-        ' The static Existing and New items are added here, before the handler is attached, so
-        ' filling the list never counts as a selection change.
         __BuildControl__control19(ctrl.Items)
         Return ctrl
     End Function
