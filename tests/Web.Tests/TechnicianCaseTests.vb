@@ -14,7 +14,13 @@ Public Class TechnicianCaseTests
     <Fact>
     Public Sub OpenCaseShowsWhatTheBackEndHolds()
         Dim b = Browser.SignedInTechnician()
-        Assert.Contains("Please wait.. getting case 1001", b.Open(Case1001))
+        b.Open("mycases.aspx")
+        b.TickUntil("TimerListAllMyCases", "This case list is extracted on")
+        Dim node = Regex.Match(b.Html, "__doPostBack\(&#39;tvMyCases&#39;,&#39;([^&]*)&#39;\)""[^>]*>[^<]*Printer on the second floor jams")
+        b.PostEvent("tvMyCases", "__EVENTARGUMENT=" & HttpUtility.HtmlDecode(node.Groups(1).Value).Replace("\\", "\"))
+        Dim link = HttpUtility.HtmlDecode(Regex.Match(b.Html, "href=""(loadcase\.aspx[^""]*)""").Groups(1).Value)
+        Assert.Equal(Case1001, link)
+        Assert.Contains("Please wait.. getting case 1001", b.Open(link))
         Dim page = Load(b)
         Assert.Contains("value=""Printer on the second floor jams""", page)
         Assert.Contains("&lt;p&gt;The printer on the second floor jams on every print job.&lt;/p&gt;", page)
@@ -59,7 +65,8 @@ Public Class TechnicianCaseTests
         Try
             Dim b = Browser.SignedInTechnician(), token = Guid.NewGuid().ToString("N")
             b.Open(url)
-            Load(b)
+            Dim address = Regex.Match(Load(b), "name=""txtCallerAddress""[^>]*>([^<]*)<").Groups(1).Value
+            Assert.Contains("3 Market Street", address)
             Assert.Contains("submitted to Team Helpdesk folder", b.Post("txtSubject=Saved " & token, "txtCallerName=Dan " & token,
                 "ddlPriority=Low", "txtNoteAdd=Note " & token, "btnSubmit=Save & Exit"))
             Threading.Thread.Sleep(1500)
@@ -68,6 +75,8 @@ Public Class TechnicianCaseTests
             Assert.Contains("value=""Saved " & token & """", page)
             Assert.Contains("value=""Dan " & token & """", page)
             Assert.Contains("<option selected=""selected"" value=""Low"">", page)
+            ' The text areas' indent that Mono writes is not saved as part of their text.
+            Assert.Equal(address, Regex.Match(page, "name=""txtCallerAddress""[^>]*>([^<]*)<").Groups(1).Value)
             Assert.Single(Regex.Matches(Regex.Match(page, "name=""txtNotes"".*?</textarea>", RegexOptions.Singleline).Value, "Note " & token))
         Finally
             Drop("SCO_CASE_DELETE", url)
@@ -210,7 +219,7 @@ Public Class TechnicianCaseTests
     ' the new-case page would; returns its loadcase.aspx address.
     Private Shared Function NewCase(subject As String, Optional technician As String = Nothing, Optional caller As String = "carol.white@example.com") As String
         technician = If(technician, "t" & Guid.NewGuid().ToString("N").Substring(0, 8) & "@helpdesk.local")
-        Ask("SCO_NEWCASE", technician, "<CallerEmail>" & caller & "</CallerEmail><CallerName>Test Caller</CallerName>" &
+        Ask("SCO_NEWCASE", technician, "<CallerEmail>" & caller & "</CallerEmail><CallerName>Test Caller</CallerName><CallerAddress>3 Market Street</CallerAddress>" &
             "<Technicians>" & technician & "</Technicians><Subject>" & subject & "</Subject><Description>Made by a test</Description>",
             "Confirmation_" & technician & ".xml")
         Dim list = Ask("SCO_MYCASES", technician, "", "MyCases_" & technician & ".xml")
