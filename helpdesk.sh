@@ -86,8 +86,9 @@ case "${1:-start}" in
   test)
     build
     trap stop EXIT
-    start
+    # The statistics program's tests need a display: a virtual one, started first so it is up in time.
     if [ -z "$DISPLAY" ]; then Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 & xvfb=$!; export DISPLAY=:99; fi
+    start
     status=0
     dotnet test Helpdesk.slnx --no-build -nologo || status=$?
     [ -n "$xvfb" ] && kill $xvfb 2>/dev/null || true

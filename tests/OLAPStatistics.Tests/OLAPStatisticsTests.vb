@@ -1,9 +1,8 @@
 Imports System.Diagnostics
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
-Imports RadarSoft.Common
 
-' One test per job of the statistics program, run under Xvfb (DISPLAY set). Modal dialogs are
+' One test per job of the statistics program, run on an X display (DISPLAY set). Modal dialogs are
 ' answered from a timer on the UI thread, as a user would answer them.
 Public Class OLAPStatisticsTests
     Private Shared ReadOnly Sample As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "HelpdeskOLAP.mdb")
@@ -27,11 +26,18 @@ Public Class OLAPStatisticsTests
         Return parent.Controls.Cast(Of Control).SelectMany(Function(x) All(Of C)(x).Concat(If(TypeOf x Is C, {CType(x, C)}, {})))
     End Function
 
-    ''' <summary>Answers the next visible form that matches, once, from a timer tick.</summary>
+    ''' <summary>Answers the next visible form that matches, once, from a timer tick. A message box
+    ''' with OK that comes first (the file dialog's notice of a missing folder) is confirmed.</summary>
     Private Shared Sub OnForm(ByVal match As Func(Of Form, Boolean), ByVal answer As Action(Of Form))
         Dim tm As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler tm.Tick, Sub()
-                                Dim d As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(x) x.Visible AndAlso match(x))
+                                Dim lst As List(Of Form) = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToList()
+                                Dim ok As Button = lst.SelectMany(Function(x) All(Of Button)(x)).FirstOrDefault(Function(b) b.Text = "OK")
+                                If ok IsNot Nothing Then
+                                    ok.PerformClick()
+                                    Return
+                                End If
+                                Dim d As Form = lst.FirstOrDefault(match)
                                 If d Is Nothing Then Return
                                 tm.Dispose()
                                 answer(d)
@@ -45,12 +51,14 @@ Public Class OLAPStatisticsTests
 
     ''' <summary>Clicks Yes in the next message box.</summary>
     Private Shared Sub OnMessageYes()
-        OnForm(Function(f) All(Of Button)(f).Any(Function(b) b.DialogResult = DialogResult.Yes),
-               Sub(f) All(Of Button)(f).First(Function(b) b.DialogResult = DialogResult.Yes).PerformClick())
+        Dim isYes As Func(Of Button, Boolean) = Function(b) b.Text.Replace("&", "") = "Yes"
+        OnForm(Function(f) All(Of Button)(f).Any(isYes), Sub(f) All(Of Button)(f).First(isYes).PerformClick())
     End Sub
 
-    ''' <summary>Types a file name into the next open/save file dialog and confirms it.</summary>
-    Private Shared Sub OnFileDialog(ByVal strFile As String)
+    ''' <summary>Types a file name into the next showing of the file dialog (opened in the file's
+    ''' folder, as a user would browse there) and confirms it.</summary>
+    Private Shared Sub OnFileDialog(ByVal dlg As FileDialog, ByVal strFile As String)
+        dlg.InitialDirectory = Path.GetDirectoryName(strFile)
         Dim isOk As Func(Of Button, Boolean) = Function(b) {"Open", "Save"}.Contains(b.Text.Replace("&", ""))
         OnForm(Function(f) All(Of Button)(f).Any(isOk),
                Sub(f)
@@ -165,10 +173,10 @@ Public Class OLAPStatisticsTests
                   Assert.False(File.Exists(strFile))
 
                   Dim strAs As String = Path.Combine(NewTempDir(), "as.olapreport")
-                  OnFileDialog(strAs)
+                  OnFileDialog(f.SaveFileDialog1, strAs)
                   f.SaveOLAPViewAsToolStripMenuItem.PerformClick()
                   f.EmptyChartGridToolStripMenuItem.PerformClick()
-                  OnFileDialog(strAs)
+                  OnFileDialog(f.OpenFileDialog1, strAs)
                   f.LoadReportViewFromFileToolStripMenuItem.PerformClick()
                   Assert.Equal(CostByCaseType, Cells(f.TolapGrid1))
                   Directory.Delete(Path.GetDirectoryName(strAs), True)
@@ -211,9 +219,9 @@ Public Class OLAPStatisticsTests
                   ' Cost by Case Type per closing date (year to hour); open cases have no closing date.
                   Assert.Contains("2023|Quarter 1|January|9|11|40||", expected)
                   Assert.Contains("|||||35|70|", expected)
-                  OnFileDialog(Path.Combine(strDir, "c.offlinecube"))
+                  OnFileDialog(f.SaveFileDialog1, Path.Combine(strDir, "c.offlinecube"))
                   f.GenerateOfflineCubeToolStripMenuItem.PerformClick()
-                  OnFileDialog(Path.Combine(strDir, "u.offlinecube"))
+                  OnFileDialog(f.SaveFileDialog1, Path.Combine(strDir, "u.offlinecube"))
                   f.SaveCubeUncompressedToolStripMenuItem.PerformClick()
                   f.Dispose()
                   Assert.Equal(&H1F, File.ReadAllBytes(Path.Combine(strDir, "c.offlinecube"))(0))
@@ -221,7 +229,7 @@ Public Class OLAPStatisticsTests
 
                   For Each strFile As String In {"c.offlinecube", "u.offlinecube"}
                       Dim g As New frmMain
-                      OnFileDialog(Path.Combine(strDir, strFile))
+                      OnFileDialog(g.OpenFileDialog1, Path.Combine(strDir, strFile))
                       g.LoadOfflineCubeToolStripMenuItem.PerformClick()
                       Assert.True(g.TolapCube1.Active)
                       g.subGridreports("Date/Time4")
