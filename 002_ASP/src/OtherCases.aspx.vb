@@ -376,16 +376,6 @@ Public Class _OtherCases
     End Sub
 
     ''' <summary>
-    ''' Mono's Timer sends no new state in an async postback, so a timer enabled or disabled there
-    ''' would keep its old state in the browser; the client timer takes it from this data item.
-    ''' </summary>
-    Protected Sub Page_PreRender(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.PreRender
-        If ScriptManager1.IsInAsyncPostBack Then
-            ScriptManager1.RegisterDataItem(TimerListAllMyCases, "[" & LCase(CStr(TimerListAllMyCases.Enabled)) & "," & TimerListAllMyCases.Interval & "]", True)
-        End If
-    End Sub
-
-    ''' <summary>
     ''' Runs at the end of every request, including each timer tick, so a result file is listed at
     ''' most once and never carries over into the next search.
     ''' </summary>

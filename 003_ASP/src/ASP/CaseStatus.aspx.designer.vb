@@ -40,16 +40,6 @@ Namespace ASP
             End Get
         End Property
 
-        ' Mono's Timer sends no state after an asynchronous postback, so the timer, which sits
-        ' outside the panel, would neither start after Submit nor stop after an answer or Cancel.
-        ' The client timer takes its enabled flag and interval from this data item.
-        Protected Overrides Sub OnPreRender(ByVal e As System.EventArgs)
-            MyBase.OnPreRender(e)
-            If Me.ScriptManager1.IsInAsyncPostBack Then
-                Me.ScriptManager1.RegisterDataItem(Me.TimerStatus, "[" & LCase(CStr(Me.TimerStatus.Enabled)) & "," & Me.TimerStatus.Interval & "]", True)
-            End If
-        End Sub
-
         <DebuggerNonUserCode()>
         Private Function __BuildControlScriptManager1() As ScriptManager
             Dim ctrl As New ScriptManager()

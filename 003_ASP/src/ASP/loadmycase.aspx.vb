@@ -66,18 +66,6 @@ Namespace ASP
         End Property
 
         ''' <summary>
-        ''' Mono's Timer sends no state after an asynchronous postback, so the timer, which sits
-        ''' outside the panel, would go on ticking after the page turned it off. The client timer
-        ''' takes its enabled flag and interval from this data item.
-        ''' </summary>
-        Protected Overrides Sub OnPreRender(ByVal e As System.EventArgs)
-            MyBase.OnPreRender(e)
-            If Me.ScriptManager1.IsInAsyncPostBack Then
-                Me.ScriptManager1.RegisterDataItem(Me.TimerLoadCase, "[" & LCase(CStr(Me.TimerLoadCase.Enabled)) & "," & Me.TimerLoadCase.Interval & "]", True)
-            End If
-        End Sub
-
-        ''' <summary>
         ''' This builds the script manager that the timer and the update panel depend on. There must
         ''' be exactly one on the page.
         ''' </summary>

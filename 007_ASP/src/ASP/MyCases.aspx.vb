@@ -46,16 +46,6 @@ Namespace ASP
             End Get
         End Property
 
-        ' Mono's Timer sends no state after an asynchronous postback, so the timer, which sits
-        ' outside the panel, would go on ticking after the page turned it off. The client timer
-        ' takes its enabled flag and interval from this data item.
-        Protected Overrides Sub OnPreRender(ByVal e As System.EventArgs)
-            MyBase.OnPreRender(e)
-            If ScriptManager1.IsInAsyncPostBack Then
-                ScriptManager1.RegisterDataItem(TimerListAllMyCases, "[" & LCase(CStr(TimerListAllMyCases.Enabled)) & "," & TimerListAllMyCases.Interval & "]", True)
-            End If
-        End Sub
-
         <DebuggerNonUserCode()>
         Private Function __BuildControlScriptManager1() As ScriptManager
             Dim ctrl As ScriptManager = New ScriptManager()

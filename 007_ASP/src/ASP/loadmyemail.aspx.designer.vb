@@ -34,16 +34,6 @@ Public Class loadmyemail_aspx
         End Get
     End Property
 
-    ' Mono's Timer sends no state after an asynchronous postback, so the timer, which sits
-    ' outside the panel, would go on ticking after the page turned it off. The client timer
-    ' takes its enabled flag and interval from this data item.
-    Protected Overrides Sub OnPreRender(ByVal e As System.EventArgs)
-        MyBase.OnPreRender(e)
-        If ScriptManager1.IsInAsyncPostBack Then
-            ScriptManager1.RegisterDataItem(TimerLoadEmail, "[" & LCase(CStr(TimerLoadEmail.Enabled)) & "," & TimerLoadEmail.Interval & "]", True)
-        End If
-    End Sub
-
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlScriptManager1() As Global.System.Web.UI.ScriptManager
         Dim ctrl As Global.System.Web.UI.ScriptManager = New Global.System.Web.UI.ScriptManager()
