@@ -57,18 +57,6 @@ Namespace ASP
             End Get
         End Property
 
-        ' Mono writes a text area's text after the tabs that indent its tag, and the browser posts
-        ' them back as part of the text (each save would add more): they are taken off again.
-        Protected Overrides Function DeterminePostBackMode() As System.Collections.Specialized.NameValueCollection
-            Dim posted As System.Collections.Specialized.NameValueCollection = MyBase.DeterminePostBackMode()
-            If posted Is Nothing Then Return Nothing
-            Dim values As New System.Collections.Specialized.NameValueCollection(posted)
-            For Each key As String In posted.AllKeys
-                If key IsNot Nothing Then values(key) = posted(key).TrimStart(ControlChars.Tab)
-            Next
-            Return values
-        End Function
-
         <DebuggerNonUserCode()>
         Private Function __BuildControlScriptManager1() As ScriptManager
             Dim ctrl As New ScriptManager()
