@@ -112,6 +112,8 @@ Public Class CustomerCasesTests
         Assert.Contains("<td>Outbox still full " & stamp & "</td>", page)
         Assert.Contains(">" & name & "</a>", page)
         Assert.Equal("log " & stamp, Download(b, page, name))
+        ' The form's text areas go back with the escalation: none is stored with Mono's indent tabs.
+        Assert.Equal("2 Market Street, Springfield", CustomerRequestTests.StoredCase("Outlook cannot send e-mail").Element("CallerAddress").Value)
     End Sub
 
     <Fact>

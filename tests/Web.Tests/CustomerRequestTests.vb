@@ -16,7 +16,7 @@ Public Class CustomerRequestTests
     End Function
 
     ''' <summary>The case with this subject in the back end's case store (run/store/store.xml), once it is there.</summary>
-    Private Shared Function StoredCase(subject As String) As XElement
+    Friend Shared Function StoredCase(subject As String) As XElement
         Dim folder = AppDomain.CurrentDomain.BaseDirectory
         Do Until IO.File.Exists(IO.Path.Combine(folder, "helpdesk.sh"))
             folder = IO.Path.GetDirectoryName(folder.TrimEnd("/"c))
