@@ -1,4 +1,4 @@
-<%@ Page Language="C#" AutoEventWireup="false" Inherits="_newCase" EnableEventValidation="false" %>
+<%@ Page Language="C#" AutoEventWireup="false" Inherits="_newCase" EnableEventValidation="false" ValidateRequest="false" %>
 <%@ Register Namespace="ASP" Assembly="App001" TagPrefix="uc1" %>
 <%@ Register Assembly="WYSIWYGEditor" Namespace="InnovaStudio" TagPrefix="innovaeditor" %>
 

@@ -1,4 +1,4 @@
-<%@ Page Language="C#" AutoEventWireup="false" EnableEventValidation="false"
+<%@ Page Language="C#" AutoEventWireup="false" EnableEventValidation="false" ValidateRequest="false"
     Inherits="ASP.newcase_aspx" ClassName="newcase_markup" %>
 <%@ Import Namespace = "InnovaStudio" %>
 <%@ Register Assembly="WYSIWYGEditor" Namespace="InnovaStudio" TagPrefix="is" %>
@@ -374,6 +374,12 @@ function UploadFile(){
             list.value = list.value + name + '\r\n';
             document.getElementById('TextBox1').value = list.value.replace(/\r\n$/, '').replace(/\r\n/g, '; ');
         }
+        // The page draws HiddenField1 again after each postback, and the browser then keeps LF alone
+        // for its line breaks; the page splits the list at CRLF, so put CRLF back each time.
+        Sys.WebForms.PageRequestManager.getInstance().add_pageLoaded(function () {
+            var list = document.getElementById('HiddenField1');
+            list.value = list.value.replace(/\r?\n/g, '\r\n');
+        });
         </script>
         <uf:footer ID="Footer" runat="server" />
 	</form>	

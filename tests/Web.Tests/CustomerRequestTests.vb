@@ -113,13 +113,13 @@ Public Class CustomerRequestTests
         Dim file = "screen-" & Guid.NewGuid().ToString("N").Substring(0, 8) & ".txt", subject = "Laptop slow " & file
         Assert.Contains("photoUploadComplete('" & file & "', false)", Upload(file))
         b.PostEvent("ddlProblemCategory", "ddlProblemCategory=Hardware")
-        b.Post("txtSubject=" & subject, "oEdit1=Takes ages to start", "ddlProblemType=Laptop", "ddlAssetName=LAPTOP-001",
+        b.Post("txtSubject=" & subject, "oEdit1=<b>urgent</b> Takes ages to start", "ddlProblemType=Laptop", "ddlAssetName=LAPTOP-001",
                "txtMyField1=R7", "ddlMyField6=Q3", "HiddenField1=" & file & vbCrLf, "btnSubmit=Submit")
         Assert.Equal("/Confirmation.aspx?mode=2", b.Url.PathAndQuery)
         Assert.Contains("your new case has been registered", b.Html)
         Assert.DoesNotContain("Thank you for your support request.", b.Html)
         Dim c = StoredCase(subject)
-        AssertStored(c, "CallerEmail=carol.white@example.com", "Description=Takes ages to start", "ProblemCategory=Hardware",
+        AssertStored(c, "CallerEmail=carol.white@example.com", "Description=<b>urgent</b> Takes ages to start", "ProblemCategory=Hardware",
                      "ProblemType=Laptop", "AssetName=LAPTOP-001", "CustomField1=R7", "CustomField6=Q3")
         Assert.EndsWith("_" & file, c.Element("Attachments").Elements().Single().Value)
         b.Open("myCases.aspx")

@@ -142,16 +142,21 @@ Public Class TechnicianCaseTests
     Public Sub AttachedFileIsListedAfterSaveAndOpens()
         Dim url = NewCase("Attachment test")
         Try
-            Dim name = "attach-" & Guid.NewGuid().ToString("N").Substring(0, 8) & ".txt", content = "attached " & name
+            Dim name = "attach-" & Guid.NewGuid().ToString("N").Substring(0, 8) & ".txt", content = "attached " & name, second = "second-" & name
             Assert.Contains("window.parent.photoUploadComplete('" & name & "', false)", Upload(name, content))
+            Assert.Contains("window.parent.photoUploadComplete('" & second & "', false)", Upload(second, content))
             Dim b = Browser.SignedInTechnician()
             b.Open(url)
             Load(b)
-            b.Post("HiddenField1=" & name & vbCrLf, "btnSubmit=Save & Exit")
+            ' A postback between upload and save draws the list again: the page puts back the CRLF the browser drops.
+            AssertListKeepsCrLf(b.PostEvent("ddlProblemCategory", "ddlProblemCategory=Software", "HiddenField1=" & name & vbCrLf & second & vbCrLf))
+            b.Post("btnSubmit=Save & Exit")
             Threading.Thread.Sleep(1500)
             b.Open(url)
-            Dim link = Regex.Match(Load(b), "<a href='(Temp\\[^']*_" & Regex.Escape(name) & ")'>" & Regex.Escape(name) & "</a>")
+            Dim page = Load(b)
+            Dim link = Regex.Match(page, "<a href='(Temp\\[^']*_" & Regex.Escape(name) & ")'>" & Regex.Escape(name) & "</a>")
             Assert.True(link.Success)
+            Assert.Contains("_" & second & "'>" & second & "</a>", page)
             Assert.Equal(content, b.Open(link.Groups(1).Value))
         Finally
             Drop("SCO_CASE_DELETE", url)
@@ -174,14 +179,26 @@ Public Class TechnicianCaseTests
         Assert.Contains("<a href='Temp\M7D2E1060006-1_battery-report.txt'>battery-report.txt</a>", page)
         page = b.Post("cmdReply=Reply")
         Assert.Matches("value=""carol.white@example.com""[^>]*name=""txtTo""", page)
-        Assert.Contains("Email sent to carol.white@example.com", b.Post("txtSubject=RE: [HD-1006] " & token, "oEdit1=Thanks", "cmdSent=Sent"))
+        Dim files = {"reply-" & token & ".txt", "reply2-" & token & ".txt"}
+        For Each f In files
+            Upload(f, "reply file")
+        Next
+        page = b.Post("txtSubject=RE: [HD-1006] " & token, "oEdit1=", "cmdSent=Sent", "HiddenField1=" & files(0) & vbCrLf & files(1) & vbCrLf)
+        Assert.Contains("The description field is empty!", page)
+        AssertListKeepsCrLf(page)
+        Assert.Contains("Email sent to carol.white@example.com", b.Post("oEdit1=Thanks", "cmdSent=Sent"))
         Threading.Thread.Sleep(1500)
         b.Open("loademail.aspx?action=forward&entryid=M7D2E1060006")
         page = b.TickUntil("TimerLoadEmail", "Email loaded")
         Assert.Contains("value=""RE: [HD-1006] Laptop battery replacement""", page)
         Assert.Matches("<input type=""text"" name=""txtTo""", page)
         b.Open(Case1006)
-        Assert.Contains("<td>RE: [HD-1006] " & token & "</td>", Load(b))
+        Dim row = Regex.Match(Load(b), "Select\$(\d+)[^<]*</a></td><td>[^<]*</td><td>RE: \[HD-1006\] " & token & "</td>").Groups(1).Value
+        b.Open(HttpUtility.HtmlDecode(Regex.Match(b.PostEvent("gvEmailHistory", "__EVENTARGUMENT=Select$" & row), "id=""hlEmailHistoryDisplay"" href=""([^""]*)""").Groups(1).Value))
+        page = b.TickUntil("TimerLoadEmail", "Email loaded")
+        For Each f In files
+            Assert.Matches("_" & Regex.Escape(f) & " ?'>" & Regex.Escape(f) & "</a>", page)
+        Next
     End Sub
 
     <Fact>
@@ -195,6 +212,11 @@ Public Class TechnicianCaseTests
         Assert.Contains("value=""Laptop battery replacement""", Load(b))
         b.Open("loadcase.aspx?id=999999&entryid=CNOSUCHCASE")
         Assert.Contains("did not answer in time", b.TickUntil("TimerLoadCase", "did not answer in time", 30))
+    End Sub
+
+    ' The page's script that puts back the CRLF between the names in HiddenField1 each time the page is drawn.
+    Friend Shared Sub AssertListKeepsCrLf(page As String)
+        Assert.Matches("add_pageLoaded\(function \(\) \{\s*var (\w+) = document.getElementById\('HiddenField1'\);\s*\1.value = \1.value.replace\(/\\r\?\\n/g, '\\r\\n'\);", page)
     End Sub
 
     ' Ticks the case page until the back end's answer is loaded.

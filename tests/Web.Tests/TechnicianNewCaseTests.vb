@@ -124,17 +124,17 @@ Public Class TechnicianNewCaseTests
         Assert.Contains("photoUploadComplete('" & attachment & "', false)", Upload(attachment, "log"))
         Dim subject = "Paper jam " & attachment
         Dim b = NewCasePage()
-        b.PostEvent("ddlProblemCategory", "ddlProblemCategory=Hardware")
+        ' The upload frame has listed the file before the category's postback draws the list again.
+        TechnicianCaseTests.AssertListKeepsCrLf(b.PostEvent("ddlProblemCategory", "ddlProblemCategory=Hardware", "HiddenField1=" & attachment & vbCrLf & "missing.txt" & vbCrLf))
         b.PostEvent("ddlCallerEmail", "ddlCallerEmail=carol.white@example.com")
         b.PostEvent("ddlAssetName", "ddlAssetName=LAPTOP-001")
         Dim request As String = Nothing
         Browser.PauseBackend()
         Try
             ' What "Add +" leaves in the technician list: each name and a CRLF.
-            b.PostEvent("", "btnSubmit=Submit", "txtSubject=" & subject, "oEdit1=Jams on every page", "ddlProblemType=Printer",
+            b.PostEvent("", "btnSubmit=Submit", "txtSubject=" & subject, "oEdit1=<b>urgent</b> Jams on every page", "ddlProblemType=Printer",
                    "ddlOrigin=Phone", "ddlSLA=Standard", "txtMyField1=R-1", "ddlMyField4=Yes", "ddlMyField6=Q2",
-                   "txtTechnicianList=john.smith@helpdesk.local" & vbCrLf & "mary.jones@helpdesk.local" & vbCrLf,
-                   "HiddenField1=" & attachment & vbCrLf & "missing.txt" & vbCrLf)
+                   "txtTechnicianList=john.smith@helpdesk.local" & vbCrLf & "mary.jones@helpdesk.local" & vbCrLf)
             Assert.EndsWith("/confirmation.aspx", b.Url.AbsolutePath)
             Assert.Contains("Please wait", b.Html)
             For Each f In Directory.GetFiles(SiteTemp(), "SupportRequest_*.xml")
@@ -149,7 +149,7 @@ Public Class TechnicianNewCaseTests
                           "<MyField1>R-1</MyField1>", "<MyField4>Yes</MyField4>", "<MyField6>Q2</MyField6>", "<SLA>Standard</SLA><DueDateSLA>True</DueDateSLA>",
                           "<DueDate>" & Due.Year & vbTab & Due.Month & vbTab & Due.Day & vbTab & "0" & vbTab & "0</DueDate>",
                           "<Technicians>john.smith@helpdesk.local/mary.jones@helpdesk.local/</Technicians>",
-                          "<Description>Jams on every page</Description><Attachments>" & attachment & "</Attachments>"}
+                          "<Description>&lt;b&gt;urgent&lt;/b&gt; Jams on every page</Description><Attachments>" & attachment & "</Attachments>"}
             Assert.Contains(part, request)
         Next
         Dim page = b.TickUntil("TimerConfirmation", "Case Number Alloted")
