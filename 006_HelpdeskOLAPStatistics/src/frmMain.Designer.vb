@@ -79,6 +79,7 @@ Partial Class frmMain
         '
         Me.tcOLAP.Controls.Add(Me.tabGrid)
         Me.tcOLAP.Controls.Add(Me.tabChart)
+        Me.tcOLAP.Dock = System.Windows.Forms.DockStyle.Fill
         Me.tcOLAP.Location = New System.Drawing.Point(0, 49)
         Me.tcOLAP.Name = "tcOLAP"
         Me.tcOLAP.SelectedIndex = 0

@@ -4,7 +4,7 @@
 Public Class frmPredefinedViews
 
     ''' <summary>
-    ''' Holds the chosen leaf node's key after the dialog hides. It is empty after Cancel, and
+    ''' Holds the chosen leaf node's key after the dialog closes. It is empty after Cancel, and
     ''' Nothing if neither button ran.
     ''' </summary>
     Public SelectedViewKey As String
@@ -155,8 +155,8 @@ E:
             If tvReports.SelectedNode.Nodes.Count = 0 Then
                 Me.Visible = False
                 SelectedViewKey = tvReports.SelectedNode.Name
-                ' Hides instead of closing so the caller can still read SelectedViewKey.
-                Me.Hide()
+                ' Closes, so the main window takes input again; the caller still reads SelectedViewKey.
+                Me.Close()
             End If
         End If
 
@@ -165,7 +165,7 @@ E:
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
 
         SelectedViewKey = ""
-        Me.Hide()
+        Me.Close()
 
     End Sub
 
@@ -178,7 +178,7 @@ E:
         If tvReports.SelectedNode IsNot Nothing Then
             Me.Visible = False
             SelectedViewKey = tvReports.SelectedNode.Name
-            Me.Hide()
+            Me.Close()
         End If
 
     End Sub

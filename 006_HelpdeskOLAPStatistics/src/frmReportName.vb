@@ -3,9 +3,9 @@ Public Class frmReportName
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
 
-        ' Empty means cancelled, because Save never hides with an empty name.
+        ' Empty means cancelled, because Save never closes with an empty name.
         strReportName = ""
-        Me.Hide()
+        Me.Close()
 
     End Sub
 
@@ -17,7 +17,7 @@ Public Class frmReportName
         If strReportName = "" Then
             MsgBox("Please enter a valid name", MsgBoxStyle.Information, "Helpdesk Statistics")
         Else
-            Me.Hide()
+            Me.Close()
         End If
 
     End Sub

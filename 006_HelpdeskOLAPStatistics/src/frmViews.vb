@@ -73,8 +73,8 @@ ErrorHandler:
         If Not lv.SelectedItems(0) Is Nothing Then
             Visible = False
             ViewFieldPath = lv.SelectedItems(0).Tag
-            ' The form is only hidden, so ViewFieldPath stays readable on this instance.
-            Me.Hide()
+            ' Closing gives the main window its input back; ViewFieldPath stays readable on this instance.
+            Me.Close()
         End If
     End Sub
     Private Sub cmdRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRemove.Click
@@ -98,7 +98,7 @@ ErrorHandler:
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         ' An empty ViewFieldPath means no view was chosen.
         ViewFieldPath = ""
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub frmViews_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

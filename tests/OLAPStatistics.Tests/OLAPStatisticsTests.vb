@@ -87,6 +87,14 @@ Public Class OLAPStatisticsTests
         Return f
     End Function
 
+    ''' <summary>The shown main window takes input (after a dialog that only hid, Mono leaves it
+    ''' disabled), and its tab control lies inside its client area.</summary>
+    Private Shared Sub AssertUsable(ByVal f As frmMain)
+        Application.DoEvents()
+        Assert.True(f.Enabled AndAlso f.MenuStrip1.Enabled AndAlso f.tsOLAP.Enabled, "main window disabled")
+        Assert.True(f.ClientRectangle.Contains(f.tcOLAP.Bounds), f.tcOLAP.Bounds.ToString() & " outside " & f.ClientSize.ToString())
+    End Sub
+
     ''' <summary>Runs Driver.Main in a process of its own, with the helpdesk library beside it as the start puts it.</summary>
     Private Shared Function Start(ByVal strArgs As String, ByVal strHome As String, Optional ByVal blnLayout As Boolean = False) As String
         File.WriteAllBytes(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "TeamHelpdeskManager.dll"), {})
@@ -118,6 +126,14 @@ Public Class OLAPStatisticsTests
     Public Sub Job2_PredefinedViewsAggregateTheCases()
         RunUI(Sub()
                   Dim f As frmMain = Loaded()
+                  f.Show()
+                  AssertUsable(f)
+                  f.Width += 200
+                  f.Height += 150
+                  AssertUsable(f)
+                  f.Width -= 400
+                  f.Height -= 300
+                  AssertUsable(f)
                   Dim keys As New List(Of String)
                   OnDialog(Of frmPredefinedViews)(Sub(d)
                                                       Dim leaves = d.tvReports.Nodes.Cast(Of TreeNode).SelectMany(Function(n) n.Nodes.Cast(Of TreeNode))
@@ -126,7 +142,13 @@ Public Class OLAPStatisticsTests
                                                       d.cmdLoad.PerformClick()
                                                   End Sub)
                   f.PredefinedViewsToolStripMenuItem.PerformClick()
+                  AssertUsable(f)
                   ' Cost is the sum of Rate per case type in the sample.
+                  Assert.Equal(CostByCaseType, Cells(f.TolapGrid1))
+                  ' Cancel in a second showing keeps the view.
+                  OnDialog(Of frmPredefinedViews)(Sub(d) d.cmdCancel.PerformClick())
+                  f.tsPredefinedViews.PerformClick()
+                  AssertUsable(f)
                   Assert.Equal(CostByCaseType, Cells(f.TolapGrid1))
                   Assert.Equal({"Measures|Incident|Problem|Request", "Cost|145|130|115"}, Cells(f.TolapChart1))
                   Assert.Equal(42, keys.Count)
@@ -143,6 +165,7 @@ Public Class OLAPStatisticsTests
     Public Sub Job3_SaveOpenLoadRemoveViews()
         RunUI(Sub()
                   Dim f As frmMain = Loaded()
+                  f.Show()
                   f.subGridreports("Cases9")
                   f.tcOLAP.SelectedIndex = 0
                   Dim strName As String = "job3 " & Guid.NewGuid().ToString("N")
@@ -152,6 +175,7 @@ Public Class OLAPStatisticsTests
                                                  d.cmdSave.PerformClick()
                                              End Sub)
                   f.SaveOLAPViewToolStripMenuItem.PerformClick()
+                  AssertUsable(f)
                   Assert.True(File.Exists(strFile))
 
                   f.EmptyChartGridToolStripMenuItem.PerformClick()
@@ -161,6 +185,7 @@ Public Class OLAPStatisticsTests
                                             d.cmdLoad.PerformClick()
                                         End Sub)
                   f.OpenOLAPViewToolStripMenuItem.PerformClick()
+                  AssertUsable(f)
                   Assert.Equal(CostByCaseType, Cells(f.TolapGrid1))
 
                   OnDialog(Of frmViews)(Sub(d)
@@ -170,6 +195,7 @@ Public Class OLAPStatisticsTests
                                             d.cmdCancel.PerformClick()
                                         End Sub)
                   f.OpenOLAPViewToolStripMenuItem.PerformClick()
+                  AssertUsable(f)
                   Assert.False(File.Exists(strFile))
 
                   Dim strAs As String = Path.Combine(NewTempDir(), "as.olapreport")
@@ -188,7 +214,13 @@ Public Class OLAPStatisticsTests
     Public Sub Job4_SynchronizeEmptyAndCloseCube()
         RunUI(Sub()
                   Dim f As frmMain = Loaded()
-                  f.subGridreports("Cases9")
+                  f.Show()
+                  OnDialog(Of frmPredefinedViews)(Sub(d)
+                                                      d.tvReports.SelectedNode = d.tvReports.Nodes.Find("Cases9", True).Single()
+                                                      d.cmdLoad.PerformClick()
+                                                  End Sub)
+                  f.tsPredefinedViews.PerformClick()
+                  AssertUsable(f)
                   f.ShowReportChart2Dimensions1Measure("Origin", "", "Cases", True)
                   f.tcOLAP.SelectedIndex = 0
                   f.SynchronizeChartGridToolStripMenuItem.PerformClick()
