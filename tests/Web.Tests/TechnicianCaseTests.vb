@@ -37,7 +37,9 @@ Public Class TechnicianCaseTests
         Assert.Contains("<td>1004</td>", page)
         Assert.Contains("<a href='Temp\1001-1_printer-log.txt'>printer-log.txt</a>", page)
         Assert.Contains(">Ongoing<", page)
-        b.Post("cmdRefreshCase=Refresh case")
+        page = b.Post("cmdRefreshCase=Refresh case")
+        Assert.DoesNotContain("id=""HiddenField1""", page)
+        AssertListKeepsCrLf(page)
         Assert.Single(Regex.Matches(Load(b), "<option[^>]*value=""Phone"">"))
     End Sub
 
@@ -214,9 +216,10 @@ Public Class TechnicianCaseTests
         Assert.Contains("did not answer in time", b.TickUntil("TimerLoadCase", "did not answer in time", 30))
     End Sub
 
-    ' The page's script that puts back the CRLF between the names in HiddenField1 each time the page is drawn.
-    Friend Shared Sub AssertListKeepsCrLf(page As String)
-        Assert.Matches("add_pageLoaded\(function \(\) \{\s*var (\w+) = document.getElementById\('HiddenField1'\);\s*\1.value = \1.value.replace\(/\\r\?\\n/g, '\\r\\n'\);", page)
+    ' The page's script that puts back the CRLF between the names in HiddenField1 each time the page is drawn;
+    ' guarded where the page also has stages drawn without HiddenField1.
+    Friend Shared Sub AssertListKeepsCrLf(page As String, Optional guarded As Boolean = True)
+        Assert.Matches("add_pageLoaded\(function \(\) \{\s*var (\w+) = document.getElementById\('HiddenField1'\);\s*" & If(guarded, "if \(\1\) ", "") & "\1.value = \1.value.replace\(/\\r\?\\n/g, '\\r\\n'\);", page)
     End Sub
 
     ' Ticks the case page until the back end's answer is loaded.

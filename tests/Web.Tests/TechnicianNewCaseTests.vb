@@ -125,7 +125,7 @@ Public Class TechnicianNewCaseTests
         Dim subject = "Paper jam " & attachment
         Dim b = NewCasePage()
         ' The upload frame has listed the file before the category's postback draws the list again.
-        TechnicianCaseTests.AssertListKeepsCrLf(b.PostEvent("ddlProblemCategory", "ddlProblemCategory=Hardware", "HiddenField1=" & attachment & vbCrLf & "missing.txt" & vbCrLf))
+        TechnicianCaseTests.AssertListKeepsCrLf(b.PostEvent("ddlProblemCategory", "ddlProblemCategory=Hardware", "HiddenField1=" & attachment & vbCrLf & "missing.txt" & vbCrLf), guarded:=False)
         b.PostEvent("ddlCallerEmail", "ddlCallerEmail=carol.white@example.com")
         b.PostEvent("ddlAssetName", "ddlAssetName=LAPTOP-001")
         Dim request As String = Nothing
