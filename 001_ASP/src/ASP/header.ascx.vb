@@ -37,7 +37,6 @@ Partial Public Class header
                 aKB.HRef = ""
             ElseIf (InStr(url, "login.aspx", CompareMethod.Binary) > 0) Then
                 spanTitle.InnerHtml = "<font size='3'><b>Log in</b></font>"
-                aKB.HRef = ""
             End If
         Catch
         End Try
