@@ -12,10 +12,12 @@ Partial Class _Confirmation
 
                 ' Mode 1 shows tableCWS and mode 2 shows tableCWA; any other number leaves both
                 ' tables visible.
-                If cMode = 1 Then
+                Dim nMode As Double
+                Double.TryParse(cMode, nMode)
+                If nMode = 1 Then
                     tableCWS.Visible = True
                     tableCWA.Visible = False
-                ElseIf cMode = 2 Then
+                ElseIf nMode = 2 Then
                     tableCWS.Visible = False
                     tableCWA.Visible = True
                 End If
