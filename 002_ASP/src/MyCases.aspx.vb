@@ -72,7 +72,7 @@ Partial Class _MyCases
             'clear the list first
             tvMyCases.Nodes.Clear()
             ' A missing or malformed file, or one with no table, throws here; the tree stays
-            ' cleared and the refresh button keeps its state.
+            ' cleared, and the catch says so and enables the refresh button.
             dsAllMyCases.ReadXml(strFile)
             'Loop for each record to create a tree 
             For i = 0 To dsAllMyCases.Tables(0).Rows.Count - 1
@@ -114,6 +114,9 @@ Partial Class _MyCases
             leafNode = Nothing
 
         Catch ex As Exception
+            lblMessage.Text = "The case list could not be read."
+            lblMessage.Visible = True
+            cmdRefreshMyCases.Enabled = True
         End Try
 
     End Sub
@@ -145,7 +148,9 @@ Partial Class _MyCases
                 Response.Redirect("login.aspx")
             End If
         Catch ex As Exception
-
+            ProgressMyCases("")
+            lblMessage.Text = "The case list request could not be sent."
+            lblMessage.Visible = True
         End Try
     End Sub
 
@@ -188,7 +193,9 @@ Partial Class _MyCases
             End If
 
         Catch ex As Exception
-
+            ProgressMyCases("")
+            lblMessage.Text = "The case list request could not be sent."
+            lblMessage.Visible = True
         End Try
     End Sub
 
@@ -249,6 +256,8 @@ Partial Class _MyCases
                     'Remove the busy control
                     ProgressMyCases("")
                     ListMyCases(strListFile)
+                    'reset time out counter
+                    lblTimeOut.Text = "0"
                     'disable the timer from ticking more
                     TimerListAllMyCases.Enabled = False
                 Else
@@ -326,15 +335,15 @@ Partial Class _MyCases
     End Sub
 
     ''' <summary>
-    ''' Runs at the end of every request of this page, so the answer file is deleted right after the
-    ''' tick that lists it; an answer must be read in the same request that finds it.
+    ''' Runs at the end of every request of this page. While the timer polls, the answer file is kept
+    ''' for the next tick; otherwise it is deleted, so it goes right after the tick that lists it.
     ''' </summary>
     Protected Sub Page_Unload(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Unload
         Dim objFileInfo As FileInfo
         Dim strListFileName As String
         strListFileName = Server.MapPath(".") & "\Temp\MyCases_" & lblTechnicianEmail.Text & ".xml"
         objFileInfo = New FileInfo(strListFileName)
-        If objFileInfo.Exists Then
+        If objFileInfo.Exists AndAlso Not TimerListAllMyCases.Enabled Then
             objFileInfo.Delete()
         End If
         objFileInfo = Nothing
