@@ -376,13 +376,14 @@ Public Class _OtherCases
     End Sub
 
     ''' <summary>
-    ''' Runs at the end of every request, including each timer tick, so a result file is listed at
-    ''' most once and never carries over into the next search.
+    ''' Runs at the end of every request. While the timer is still polling, the result file is kept
+    ''' for the next tick; otherwise it is removed, so a result file is listed at most once and
+    ''' never carries over into the next search.
     ''' </summary>
     Protected Sub Page_Unload(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Unload
         Dim filPath As String = Server.MapPath(".") & "\Temp\OtherCases_" & lblTechnicianEmail.Text & ".xml"
         Dim fi As New System.IO.fileinfo(filPath)
-        If fi.Exists Then fi.Delete()
+        If fi.Exists And Not TimerListAllMyCases.Enabled Then fi.Delete()
         fi = Nothing
     End Sub
 End Class
