@@ -48,12 +48,19 @@ Partial Class _Confirmation
             ' lblTechnicianEmail.
             Dim strXMLFilePath As String = Server.MapPath(".") & "\Temp\Confirmation_" & lblTechnicianEmail.Text & ".xml"
             myfFileConfirmationXML = New FileInfo(strXMLFilePath)
+            Dim strCaseNumber As String = Nothing
             If myfFileConfirmationXML Is Nothing = False And myfFileConfirmationXML.Exists = True Then
-                ' Polling stops as soon as the file exists, before it is read, so a read failure
-                ' below does not cause a retry.
+                Try
+                    strCaseNumber = Me.GetCaseNumberFromXML(strXMLFilePath)
+                Catch exRead As Exception
+                End Try
+            End If
+            If strCaseNumber IsNot Nothing Then
+                ' Polling stops once the file exists and has been read. A file that cannot be read
+                ' yet is treated as a waiting tick.
                 TimerConfirmation.Enabled = False
                 ProgressCase("Confirmation Received!", False)
-                spanConfirmation.InnerHtml = "Case Number Alloted : <font size='2'><b>" & Me.GetCaseNumberFromXML(strXMLFilePath) & "</font></b>"
+                spanConfirmation.InnerHtml = "Case Number Alloted : <font size='2'><b>" & strCaseNumber & "</font></b>"
                 spanConfirmation.Visible = True
             Else
                 ' Each waiting tick adds the timer interval to the counter. At 10000 ms, the
@@ -72,8 +79,7 @@ Partial Class _Confirmation
                 End If
             End If
         Catch ex As Exception
-            ' Any failure, including an unreadable confirmation file, stops polling and leaves the
-            ' current message as it is.
+            ' Any other failure stops polling and leaves the current message as it is.
             TimerConfirmation.Enabled = False
         End Try
     End Sub
