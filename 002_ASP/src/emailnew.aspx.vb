@@ -221,6 +221,7 @@ Partial Public Class _LoadEmail
                     End If
                 End If
             Catch ex As Exception
+                ProgressCase("Unable to load the email.", False)
                 TimerLoadEmail.Enabled = False
             End Try
         Else
@@ -324,7 +325,7 @@ Partial Public Class _LoadEmail
                 For i = 0 To dicList.Count - 1
                     temp = Server.MapPath(".") & "\Temp\" & dicList.Item(i)
                     filePath = New System.IO.FileInfo(temp)
-                    If filePath.Exists Then
+                    If filePath.Exists AndAlso Path.GetFileName(CStr(dicList.Item(i))) = CStr(dicList.Item(i)) Then
                         If AttachmentString = "" Then
                             AttachmentString = dicList.Item(i)
                         Else
@@ -388,9 +389,9 @@ Partial Public Class _LoadEmail
                 xmlNode = xmlNodeParent.ChildNodes.Item(i)
                 If xmlNode.InnerText <> "" Then
                     If strHtml = "" Then
-                        strHtml = "<img border='0' src='images/attachment.png'>&nbsp;<a href='Temp\" & xmlNode.InnerText & "'>" & GetActualAttachmentName(xmlNode.InnerText) & "</a>"
+                        strHtml = "<img border='0' src='images/attachment.png'>&nbsp;<a href='Temp\" & Server.HtmlEncode(xmlNode.InnerText) & "'>" & Server.HtmlEncode(GetActualAttachmentName(xmlNode.InnerText)) & "</a>"
                     Else
-                        strHtml = strHtml & "<br><img border='0' src='images/attachment.png'>&nbsp;<a href='Temp\" & xmlNode.InnerText & " '>" & GetActualAttachmentName(xmlNode.InnerText) & "</a>"
+                        strHtml = strHtml & "<br><img border='0' src='images/attachment.png'>&nbsp;<a href='Temp\" & Server.HtmlEncode(xmlNode.InnerText) & " '>" & Server.HtmlEncode(GetActualAttachmentName(xmlNode.InnerText)) & "</a>"
                     End If
                 End If
             Next
@@ -424,7 +425,10 @@ Partial Public Class _LoadEmail
                     txtFrom.Text = GetTagValueFromXMLDocument(xmlEmail, "From")
             End Select
 
-            ddlPriority.SelectedIndex = GetTagValueFromXMLDocument(xmlEmail, "Importance")
+            Dim intImportance As Integer
+            If Integer.TryParse(GetTagValueFromXMLDocument(xmlEmail, "Importance"), intImportance) AndAlso intImportance >= 0 AndAlso intImportance < ddlPriority.Items.Count Then
+                ddlPriority.SelectedIndex = intImportance
+            End If
             TableCase.Visible = True
 
 
@@ -435,7 +439,7 @@ Partial Public Class _LoadEmail
             End If
             spanAttachments.InnerHtml = strAttachments
         Catch ex As Exception
-
+            ProgressCase("Unable to load the email.", False)
         End Try
         xmlEmail = Nothing
 
@@ -453,7 +457,7 @@ Partial Public Class _LoadEmail
         End If
         Dim EmailFile As New System.IO.FileInfo(strEmailFile)
         'Check first is the email exists
-        If EmailFile.Exists Then
+        If EmailFile.Exists AndAlso Not TimerLoadEmail.Enabled Then
             EmailFile.Delete()
         End If
         EmailFile = Nothing
