@@ -81,6 +81,8 @@ Partial Class _CaseStatus
             End If
         Catch ex As Exception
             TimerStatus.Enabled = False
+            ProgressStatus("Unable to retrieve the case status. Please try again.", False)
+            tableStatusSearch.Visible = True
         End Try
     End Sub
 
