@@ -269,6 +269,7 @@ Public Class _LoadMyCase
                 End If
             Catch ex As Exception
                 TimerLoadCase.Enabled = False
+                ProgressCase("Case " & lblSelectedCaseNumber.Text & " could not be loaded.", False)
             End Try
         Else
 
@@ -533,11 +534,11 @@ Public Class _LoadMyCase
                 objXMLNode = objXMLNodeList.ChildNodes.Item(intCtr)
                 If objXMLNode.InnerText <> "" Then
                     If strOne = "" Then
-                        strOne = "<img border='0' src='images/attachment.png'>&nbsp;<a href='Temp\" & objXMLNode.InnerText & "'>" & GetActualAttachmentName(objXMLNode.InnerText) & "</a>"
+                        strOne = "<img border='0' src='images/attachment.png'>&nbsp;<a href='Temp\" & HttpUtility.HtmlAttributeEncode(objXMLNode.InnerText) & "'>" & HttpUtility.HtmlEncode(GetActualAttachmentName(objXMLNode.InnerText)) & "</a>"
                     Else
                         strOne = strOne & "<br><img border='0' src='images/attachment.png'>&nbsp;<a href='Temp\" & _
-                        objXMLNode.InnerText & "'>" & _
-                        GetActualAttachmentName(objXMLNode.InnerText) & "</a>"
+                        HttpUtility.HtmlAttributeEncode(objXMLNode.InnerText) & "'>" & _
+                        HttpUtility.HtmlEncode(GetActualAttachmentName(objXMLNode.InnerText)) & "</a>"
                     End If
                 End If
             Next
@@ -558,12 +559,12 @@ Public Class _LoadMyCase
             txtNotes.Text = GetTagValueFromXMLDocument(objXMLFile, "Notes")
             spanCaseSubject.InnerHtml = GetTagValueFromXMLDocument(objXMLFile, "Subject")
             txtCreatedBy.Text = GetTagValueFromXMLDocument(objXMLFile, "CreatedBy")
-            txtDateCreated.Text = StringToDate(GetTagValueFromXMLDocument(objXMLFile, "DateCreated"))
-            txtLastModified.Text = StringToDate(GetTagValueFromXMLDocument(objXMLFile, "LastModified"))
+            txtDateCreated.Text = StringToDateText(GetTagValueFromXMLDocument(objXMLFile, "DateCreated"))
+            txtLastModified.Text = StringToDateText(GetTagValueFromXMLDocument(objXMLFile, "LastModified"))
             txtOrigin.Text = GetTagValueFromXMLDocument(objXMLFile, "Origin")
             Dim blnIsClosed As Boolean = GetTagValueFromXMLDocument(objXMLFile, "IsResolved")
             If blnIsClosed Then
-                txtDateClosed.Text = StringToDate(GetTagValueFromXMLDocument(objXMLFile, "DateClosed"))
+                txtDateClosed.Text = StringToDateText(GetTagValueFromXMLDocument(objXMLFile, "DateClosed"))
                 txtDateClosed.Visible = True
                 lblClosedDate.Visible = True
                 lblCaseType.Text = "Resolved"
@@ -603,7 +604,7 @@ Public Class _LoadMyCase
             txtMyField9.Text = GetTagValueFromXMLDocument(objXMLFile, "CustomField9")
             txtMyField10.Text = GetTagValueFromXMLDocument(objXMLFile, "CustomField10")
 
-            txtDueDate.Text = StringToDate(GetTagValueFromXMLDocument(objXMLFile, "DueDate"))
+            txtDueDate.Text = StringToDateText(GetTagValueFromXMLDocument(objXMLFile, "DueDate"))
             Dim strTechnicians As String = GetTagValueFromXMLDocument(objXMLFile, "Technicians")
             txtTechnicianList.Text = Replace(strTechnicians, "/", vbCrLf)
             lblTotalTimeSpent.Text = GetTagValueFromXMLDocument(objXMLFile, "TimeSpent")
@@ -614,6 +615,7 @@ Public Class _LoadMyCase
             TableCase.Visible = True
             tableCaseBody.Visible = True
         Catch ex As Exception
+            ProgressCase("Case " & lblSelectedCaseNumber.Text & " could not be displayed.", False)
 
         End Try
         objXMLFile = Nothing
@@ -624,7 +626,7 @@ Public Class _LoadMyCase
         If IsValidFileName(lblSelectedCaseNumber.Text) Then
             Dim strFile As String = Server.MapPath(".") & "\Temp\" & lblSelectedCaseNumber.Text & ".xml"
             Dim objFileInfo As New FileInfo(strFile)
-            If objFileInfo.Exists Then
+            If objFileInfo.Exists AndAlso Not TimerLoadCase.Enabled Then
                 objFileInfo.Delete()
             End If
             objFileInfo = Nothing
@@ -766,6 +768,13 @@ Public Class _LoadMyCase
         Else
             Return (Now)
         End If
+    End Function
+
+    Private Function StringToDateText(ByVal strDate As String) As String
+        If strDate = "" Then
+            Return ""
+        End If
+        Return CStr(StringToDate(strDate))
     End Function
 
 
