@@ -158,14 +158,18 @@ Partial Public Class _newCase
                 Exit Sub
             End If
 
-            ' Any exception while building or saving the request is discarded by the Catch. The
-            ' user then stays on the page with no warning shown.
+            ' Any exception while building or saving the request is caught by the Catch. The
+            ' user then stays on the page and a warning is shown.
             CreateXMLRequest("SCO_NEWCASE")
-            ' Response.Redirect ends the request by raising ThreadAbortException. The empty Catch
-            ' below receives it, but the runtime raises it again, so the redirect still takes
-            ' place.
+            ' Response.Redirect ends the request by raising ThreadAbortException. The Catch
+            ' below receives it without a warning, but the runtime raises it again, so the
+            ' redirect still takes place.
             Response.Redirect("Confirmation.aspx?mode=2")
         Catch exp
+            If Not TypeOf exp Is System.Threading.ThreadAbortException Then
+                lblCaseWarning.Text = "The support request could not be saved. Please try again."
+                lblCaseWarning.Visible = True
+            End If
         End Try
     End Sub
 
