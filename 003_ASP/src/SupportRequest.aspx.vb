@@ -147,10 +147,13 @@ Partial Class _SupportRequest
 
          ' Response.Redirect ends the request by aborting the thread. The runtime raises that
          ' abort again after the empty Catch. Any other exception from CreateXMLRequest skips the
-         ' redirect and shows no message.
+         ' redirect and shows a warning.
          Response.Redirect("Confirmation.aspx?mode=1")
-      Catch ex As Exception
+      Catch ex As System.Threading.ThreadAbortException
 
+      Catch ex As Exception
+         lblCaseWarning.Text = "The support request could not be saved. Please try again later."
+         lblCaseWarning.Visible = True
       End Try
    End Sub 'btnSubmit_Click
 
