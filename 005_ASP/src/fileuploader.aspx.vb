@@ -19,10 +19,11 @@ Partial Class fileuploader_aspx
 
     Private Sub UploadPhoto()
         Dim script As String = String.Empty
+        Dim fileName As String = System.IO.Path.GetFileName(filPhoto.FileName)
 
-        If String.IsNullOrEmpty(script) Then
-            filPhoto.SaveAs(Server.MapPath(".") + "\Temp\" + filPhoto.FileName)
-            script = String.Format(SCRIPT_TEMPLATE, HttpUtility.JavaScriptStringEncode(filPhoto.FileName), "false")
+        If String.IsNullOrEmpty(script) AndAlso fileName <> "" Then
+            filPhoto.SaveAs(Server.MapPath(".") + "\Temp\" + fileName)
+            script = String.Format(SCRIPT_TEMPLATE, HttpUtility.JavaScriptStringEncode(fileName), "false")
         End If
 
         ClientScript.RegisterStartupScript(Me.GetType(), "uploadNotify", script)
