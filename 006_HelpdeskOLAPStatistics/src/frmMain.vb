@@ -163,7 +163,7 @@ L0:
                 mesOld.AggregateFunction = TFunction.Max
                 mesOld = .AddMeasure(dt, "CaseNumber", "Cases")
                 mesOld.DefaultFormat = ""
-                mesOld.AggregateFunction = TFunction.Max
+                mesOld.AggregateFunction = TFunction.Count
 
                 mesOld = .AddCalculatedMeasure(dt, GetType(Double), "Average Time Spent (hrs)")
                 mesOld.DefaultFormat = ""
@@ -199,7 +199,7 @@ L0:
                 thCallerDepartment = .AddHierarchy("Callers", dt, "CallerDepartment", , "Caller Department")
                 thCallerCompany = .AddHierarchy("Callers", dt, "CallerCompany", , "Caller Company")
                 .MakeUpCompositeHierarchy("Callers", "Caller by Department", New TCubeHierarchy() {thCallerDepartment, thCaller})
-                .MakeUpCompositeHierarchy("Callers", "Caller by Company", New TCubeHierarchy() {thCallerDepartment, thCallerCompany})
+                .MakeUpCompositeHierarchy("Callers", "Caller by Company", New TCubeHierarchy() {thCallerCompany, thCaller})
 
                 .AddDimension("Technician")
                 .AddHierarchy("Technician", dt, "Technicians", , "Technician Name")
@@ -1214,8 +1214,9 @@ L0:
 
             .FilterIndex = 0
             .OverwritePrompt = True
-            .ShowDialog()
-            strFilePath = .FileName
+            If .ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                strFilePath = .FileName
+            End If
         End With
 
         ShowSaveOfflineCubeToFile = strFilePath
@@ -1248,8 +1249,9 @@ L0:
                 .Filter = "Offline Cube file (*.offlinecube)|*.offlinecube"
                 .FilterIndex = 0
                 .Multiselect = False
-                .ShowDialog()
-                strFilePath = .FileName
+                If .ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                    strFilePath = .FileName
+                End If
             End With
         Else
             strFilePath = strCubeFilePath
@@ -1285,8 +1287,9 @@ L0:
             .Filter = "OLAP Report View (*.olapreport)|*.olapreport"
             .FilterIndex = 0
             .Multiselect = False
-            .ShowDialog()
-            strFilePath = .FileName
+            If .ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                strFilePath = .FileName
+            End If
         End With
 
 
@@ -1310,8 +1313,9 @@ L0:
             .Filter = "OLAP Report View (*.olapreport)|*.olapreport"
             .FilterIndex = 0
             .OverwritePrompt = True
-            .ShowDialog()
-            strFilePath = .FileName
+            If .ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                strFilePath = .FileName
+            End If
         End With
 
         ShowSaveReportViewToFile = strFilePath
