@@ -15,12 +15,13 @@ Module modErrorHandling
                                  ByVal intErrorLine As Integer, ByVal strSubRoutine As String)
         ' Errors raised while reporting an error are swallowed, so the handler never calls itself
         ' again.
+        Dim strSource As String = Err.Source
         On Error GoTo ErrorHandler
         Err.Clear()
         ' Set up the error report message
         Dim strError As String = "At Line: " & intErrorLine & vbNewLine & _
         "In Function: " & strSubRoutine & vbNewLine & _
-        "Source: " & Err.Source & vbNewLine & _
+        "Source: " & strSource & vbNewLine & _
         "Exception Number: " & intErrorNumber & vbNewLine & _
         "Exception Description: " & strErrorDescription & vbNewLine & _
         "OS:" & My.Computer.Info.OSVersion & " (" & My.Computer.Info.OSPlatform & ")" & vbNewLine & vbNewLine
@@ -75,7 +76,6 @@ ErrorHandler:
                 '11230:
                 .Display()
 
-                Err.Clear()
             End With
 
             '11250:
@@ -86,6 +86,7 @@ ErrorHandler:
                 '11280:
                 MsgBox("Failed to send error email using MS Outlook!", MsgBoxStyle.Critical, "Helpdesk Statistics")
             End If
+            Err.Clear()
         End If
 
         oMailItem = Nothing
