@@ -86,7 +86,7 @@ Partial Class KnowledgeBasePage
             Next
         End If
 
-        If ds.Tables(0).Rows.Count > 0 Then
+        If ddlProblemType.Items.Count > 1 Then
             ddlProblemType.Enabled = True
         Else
             ddlProblemType.Enabled = False
@@ -103,6 +103,7 @@ Partial Class KnowledgeBasePage
         Dim strFileName As String = Server.MapPath(".") + "\Bin\Data_" + ddlProblemCategory.SelectedItem.Text + ".xml"
 
         tvProblems.Nodes.Clear()
+        ViewState("KBSearch") = False
 
         Try
 
@@ -172,9 +173,20 @@ Partial Class KnowledgeBasePage
                 spanSubject.InnerHtml = "<font size='3'><b>" + tvProblems.SelectedNode.Text + "</b></font>"
                 spanDescription.InnerHtml = tvProblems.SelectedNode.ToolTip
 
-                ' ImageToolTip carries the article id set when the node was built. Category and
-                ' type come from the dropdowns' current selection.
-                lblPrintableVersion.Text = "<a target=""_blank"" href='ShowKB.aspx?category=" + WebFriendlyEncode(ddlProblemCategory.SelectedItem.Text) + "&type=" + WebFriendlyEncode(ddlProblemType.SelectedItem.Text) + "&id=" + tvProblems.SelectedNode.ImageToolTip + " '>Printable version</a>"
+                ' ImageToolTip carries the article id set when the node was built. For search
+                ' results the node's Value holds category and type; otherwise they come from the
+                ' dropdowns' current selection.
+                Dim strCategory As String
+                Dim strType As String
+                If CBool(ViewState("KBSearch")) Then
+                    Dim intSep As Integer = tvProblems.SelectedNode.Value.IndexOf("|")
+                    strCategory = tvProblems.SelectedNode.Value.Substring(0, intSep)
+                    strType = tvProblems.SelectedNode.Value.Substring(intSep + 1)
+                Else
+                    strCategory = ddlProblemCategory.SelectedItem.Text
+                    strType = ddlProblemType.SelectedItem.Text
+                End If
+                lblPrintableVersion.Text = "<a target=""_blank"" href='ShowKB.aspx?category=" + WebFriendlyEncode(strCategory) + "&type=" + WebFriendlyEncode(strType) + "&id=" + tvProblems.SelectedNode.ImageToolTip + " '>Printable version</a>"
                 tableDescription.Visible = True
             End If
         Catch ex As Exception
@@ -196,6 +208,7 @@ Partial Class KnowledgeBasePage
         Try
             If KeyWord <> "" Then
                 tvProblems.Nodes.Clear()
+                ViewState("KBSearch") = True
                 tableDescription.Visible = False
 
                 ' More than one item means at least one real category follows the placeholder.
@@ -232,7 +245,11 @@ Partial Class KnowledgeBasePage
 
                                     If Not XMLRootNode Is Nothing Then
                                         If XMLRootNode.Count > 0 Then
+                                            Dim intFirstNew As Integer = trnRoot.ChildNodes.Count
                                             Me.PopulateNodeListToTreeview(trnRoot, XMLRootNode)
+                                            For intNew As Integer = intFirstNew To trnRoot.ChildNodes.Count - 1
+                                                trnRoot.ChildNodes(intNew).Value = strCategory & "|" & trnRoot.ChildNodes(intNew).Value
+                                            Next
                                         End If
                                     End If
                                 End If
@@ -287,7 +304,7 @@ Partial Class KnowledgeBasePage
         strDecoded = Replace(strDecoded, "?", "%3F")
         strDecoded = Replace(strDecoded, "/", "%2F")
         strDecoded = Replace(strDecoded, ":", "%3A")
-        strDecoded = Replace(strDecoded, "$", "%26")
+        strDecoded = Replace(strDecoded, "$", "%24")
         strDecoded = Replace(strDecoded, ",", "%2C")
         strDecoded = Replace(strDecoded, "<", "%3C")
         strDecoded = Replace(strDecoded, ">", "%3E")
