@@ -159,6 +159,7 @@ Public Class _LoadMyEmail
                     TimerLoadEmail.Enabled = False
                 End If
             Catch ex As Exception
+                ProgressCase("Unable to load the email. Please try again.", False)
                 TimerLoadEmail.Enabled = False
             End Try
         Else '--> ID not grabbed.. means session has timed out and values are removed by asp.net
@@ -274,9 +275,9 @@ Public Class _LoadMyEmail
                 objAttachmentNode = objNode.ChildNodes.Item(intCount)
                 If objAttachmentNode.InnerText <> "" Then
                     If strCurrHTML = "" Then
-                        strCurrHTML = "<img border='0' src='images/attachment.png'>&nbsp;<a href='Temp\" & objAttachmentNode.InnerText & "'>" & GetActualAttachmentName(objAttachmentNode.InnerText) & "</a>"
+                        strCurrHTML = "<img border='0' src='images/attachment.png'>&nbsp;<a href='Temp\" & Server.HtmlEncode(objAttachmentNode.InnerText) & "'>" & Server.HtmlEncode(GetActualAttachmentName(objAttachmentNode.InnerText)) & "</a>"
                     Else
-                        strCurrHTML = strCurrHTML & "<br><img border='0' src='images/attachment.png'>&nbsp;<a href='Temp\" & objAttachmentNode.InnerText & " '>" & GetActualAttachmentName(objAttachmentNode.InnerText) & "</a>"
+                        strCurrHTML = strCurrHTML & "<br><img border='0' src='images/attachment.png'>&nbsp;<a href='Temp\" & Server.HtmlEncode(objAttachmentNode.InnerText) & " '>" & Server.HtmlEncode(GetActualAttachmentName(objAttachmentNode.InnerText)) & "</a>"
                     End If
                 End If
             Next
@@ -291,7 +292,7 @@ Public Class _LoadMyEmail
         Try
             lblReceived.Text = GetTagValueFromXMLDocument(objXDoc, "ReceivedDate")
             spanEmailBody.InnerHtml = GetTagValueFromXMLDocument(objXDoc, "Description")
-            spanEmailSubject.InnerHtml = GetTagValueFromXMLDocument(objXDoc, "Subject")
+            spanEmailSubject.InnerText = GetTagValueFromXMLDocument(objXDoc, "Subject")
             TableCase.Visible = True
 
             'Updating attachment list
@@ -313,7 +314,7 @@ Public Class _LoadMyEmail
         Dim objFileInfo As System.IO.FileInfo
         strEmailEntryID = CStr(lblEmailEntryID.Text)
         strFilePath = GetEntryFilePath(strEmailEntryID)
-        If strFilePath = "" Then
+        If strFilePath = "" OrElse TimerLoadEmail.Enabled = True Then
             Exit Sub
         End If
         objFileInfo = New System.IO.FileInfo(strFilePath)
