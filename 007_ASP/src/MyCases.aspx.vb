@@ -114,7 +114,9 @@ Partial Class _MyCases
             lnd_ChildNode = Nothing
 
         Catch ex As Exception
-
+            lblMessage.Text = "The case list could not be read."
+            lblMessage.Visible = True
+            cmdRefreshMyCases.Enabled = True
         End Try
     End Sub
     '*******************************************************************************************************************************
@@ -146,7 +148,9 @@ Partial Class _MyCases
                 Response.Redirect("login.aspx")
             End If
         Catch ex As Exception
-
+            ProgressMyCases("")
+            lblMessage.Text = "The case list could not be requested. Please try again later."
+            lblMessage.Visible = True
         End Try
     End Sub
     '*******************************************************************************************************************************
@@ -191,7 +195,9 @@ Partial Class _MyCases
                 Response.Redirect("login.aspx")
             End If
         Catch ex As Exception
-
+            ProgressMyCases("")
+            lblMessage.Text = "The case list could not be requested. Please try again later."
+            lblMessage.Visible = True
         End Try
     End Sub
     '*******************************************************************************************************************************
@@ -277,6 +283,7 @@ Partial Class _MyCases
                 If filExistingMyCases.Exists Then
                     ProgressMyCases("")
                     ListMyCases(strMyCasesXMLFile)
+                    lblTimeOut.Text = "0"
                     Me.TimerListAllMyCases.Enabled = False
                 Else
                     If CType(lblTimeOut.Text, Long) <= 120000 Then
@@ -358,7 +365,7 @@ Partial Class _MyCases
         strExistingMyCasesFalePath = Server.MapPath(".") & "\Temp\MyCases_" & lblCustomerEmail.Text & ".xml"
         filExistingMyCases = New FileInfo(strExistingMyCasesFalePath)
 
-        If filExistingMyCases.Exists = True Then
+        If filExistingMyCases.Exists = True AndAlso Not TimerListAllMyCases.Enabled Then
             filExistingMyCases.Delete()
         End If
 
