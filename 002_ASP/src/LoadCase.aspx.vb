@@ -1154,9 +1154,9 @@ Partial Class _LoadCase
                 objXMLNode = objAttachmentNode.ChildNodes.Item(lngCounter)
                 If objXMLNode.InnerText <> "" Then
                     If strHTML = "" Then
-                        strHTML = "<img border='0' src='images/attachment.png'>&nbsp;<a href='Temp\" & objXMLNode.InnerText & "'>" & GetActualAttachmentName(objXMLNode.InnerText) & "</a>"
+                        strHTML = "<img border='0' src='images/attachment.png'>&nbsp;<a href='Temp\" & Server.HtmlEncode(objXMLNode.InnerText) & "'>" & Server.HtmlEncode(GetActualAttachmentName(objXMLNode.InnerText)) & "</a>"
                     Else
-                        strHTML = strHTML & "<br>" & "<img border='0' src='images/attachment.png'>&nbsp;<a href='Temp\" & objXMLNode.InnerText & "'>" & GetActualAttachmentName(objXMLNode.InnerText) & "</a>"
+                        strHTML = strHTML & "<br>" & "<img border='0' src='images/attachment.png'>&nbsp;<a href='Temp\" & Server.HtmlEncode(objXMLNode.InnerText) & "'>" & Server.HtmlEncode(GetActualAttachmentName(objXMLNode.InnerText)) & "</a>"
                     End If
                 End If
             Next
@@ -1330,7 +1330,7 @@ Partial Class _LoadCase
         strFilePath = GetTempFilePath(lblSelectedCaseNumber.Text & ".xml")
         If strFilePath <> "" Then
             myFile = New IO.FileInfo(strFilePath)
-            If myFile.Exists Then
+            If myFile.Exists AndAlso Not TimerLoadCase.Enabled Then
                 myFile.Delete()
             End If
         End If
