@@ -157,6 +157,11 @@ Public Class OLAPStatisticsTests
                       Assert.True(f.TolapGrid1.Measures.Any(Function(m) m.Visible) AndAlso f.TolapGrid1.AxesLayout.RowAxis.Count = 1, strKey)
                       Assert.True(f.TolapChart1.Measures.Any(Function(m) m.Visible), strKey)
                   Next
+                  ' Cases counts the cases of each type; Caller by Company lists the callers under their company.
+                  f.subGridreports("Cases4")
+                  Assert.Equal({"Case Type|Cases", "Incident|5", "Problem|3", "Request|4"}, Cells(f.TolapGrid1))
+                  f.subGridreports("Callers1")
+                  Assert.StartsWith("Caller Company|Caller Name|", Cells(f.TolapGrid1)(0))
                   f.Dispose()
               End Sub)
     End Sub
@@ -180,12 +185,15 @@ Public Class OLAPStatisticsTests
 
                   f.EmptyChartGridToolStripMenuItem.PerformClick()
                   Dim pick = Function(d As frmViews) d.lv.Items.Cast(Of ListViewItem).First(Function(i) i.Text.Contains(strName))
+                  Dim strListed As String = ""
                   OnDialog(Of frmViews)(Sub(d)
+                                            strListed = pick(d).Text
                                             pick(d).Selected = True
                                             d.cmdLoad.PerformClick()
                                         End Sub)
                   f.OpenOLAPViewToolStripMenuItem.PerformClick()
                   AssertUsable(f)
+                  Assert.Equal(strName, strListed)
                   Assert.Equal(CostByCaseType, Cells(f.TolapGrid1))
 
                   OnDialog(Of frmViews)(Sub(d)
@@ -253,6 +261,10 @@ Public Class OLAPStatisticsTests
                   Assert.Contains("|||||35|70|", expected)
                   OnFileDialog(f.SaveFileDialog1, Path.Combine(strDir, "c.offlinecube"))
                   f.GenerateOfflineCubeToolStripMenuItem.PerformClick()
+                  ' Cancelling the next save writes nothing, not even to the file saved before.
+                  OnForm(Function(x) All(Of Button)(x).Any(Function(b) b.Text.Replace("&", "") = "Save"),
+                         Sub(x) All(Of Button)(x).First(Function(b) b.Text = "Cancel").PerformClick())
+                  f.SaveCubeUncompressedToolStripMenuItem.PerformClick()
                   OnFileDialog(f.SaveFileDialog1, Path.Combine(strDir, "u.offlinecube"))
                   f.SaveCubeUncompressedToolStripMenuItem.PerformClick()
                   f.Dispose()
@@ -301,6 +313,7 @@ Public Class OLAPStatisticsTests
                   Assert.Matches("^Build \d+\.\d+", strBuild)
                   Assert.Contains("fMain.LoadDB", strReport)
                   Assert.Contains("Could not find file", strReport)
+                  Assert.Matches("Source: \S", strReport)
                   Dim mail As String = Directory.GetFiles(strOutbox).Except(before).Single()
                   Assert.Contains(strReport.Trim(), File.ReadAllText(mail))
                   File.Delete(mail)
