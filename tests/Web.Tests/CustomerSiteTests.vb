@@ -31,7 +31,7 @@ Public Class CustomerSiteTests
     <Fact>
     Public Sub EmptyEmailIsCaughtByItsValidator()
         Dim b As New Browser(Browser.Customer)
-        b.Open("login.aspx")
+        Assert.Contains("id=""TopHeader_aKB"" href=""KB.aspx""", b.Open("login.aspx"))
         Dim page = b.Post("txtEmail=", "btnLogin=Login")
         Assert.EndsWith("/login.aspx", b.Url.AbsolutePath)
         Assert.Contains("Please enter your e-mail address.", page)
@@ -72,6 +72,9 @@ Public Class CustomerSiteTests
         For Each id In {"(101)", "(102)", "(103)", "(302)"}
             Assert.Contains(id, page)
         Next
+        ' A result from another category links its printable version to its own category and type.
+        Dim arg = Regex.Match(page, "__doPostBack\(&#39;tvProblems&#39;,&#39;([^&]*)&#39;\)""[^>]*>\(302\)").Groups(1).Value
+        Assert.Contains("ShowKB.aspx?category=Network&type=Wi-Fi&id=302", b.PostEvent("tvProblems", "__EVENTARGUMENT=" & arg))
         Assert.Contains("No search results found for 'zebra'", b.Post("txtKeywords=zebra", "cmdSearch=Search"))
     End Sub
 
