@@ -3,7 +3,7 @@ Imports System.Text.RegularExpressions
 Imports System.Web
 Imports Xunit
 
-' Issue: signed-in customers list their cases (myCases.aspx), open one (loadmycase.aspx) to add
+' Signed-in customers list their cases (myCases.aspx), open one (loadmycase.aspx) to add
 ' details, escalate, reopen or withdraw it, and read its e-mails (loadmyemail.aspx).
 ' Sample store: alice 1001 (open) and 1004 (resolved), bob 1002 (open) and 1003 (resolved),
 ' carol 1005 and 1006 (open). Job 3 writes to bob's 1002, job 4 withdraws and re-opens carol's 1005.

@@ -2,7 +2,7 @@ Imports System.Net.Http
 Imports System.Text.RegularExpressions
 Imports Xunit
 
-' Issue: customers submit support requests and new cases, get the confirmation, and check a case's status.
+' Customers submit support requests and new cases, get the confirmation, and check a case's status.
 Public Class CustomerRequestTests
     ''' <summary>Uploads a file through the upload frame's page as its form does; returns the page's answer.</summary>
     Private Shared Function Upload(name As String) As String

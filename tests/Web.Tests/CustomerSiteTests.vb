@@ -1,7 +1,7 @@
 Imports System.Text.RegularExpressions
 Imports Xunit
 
-' Issue: the customer site: home page, customer sign-in and out, knowledge base and its printable articles.
+' The customer site: home page, customer sign-in and out, knowledge base and its printable articles.
 Public Class CustomerSiteTests
     <Fact>
     Public Sub HomeShowsCustomerHeaderWithHomeCurrent()

@@ -4,7 +4,7 @@ Imports System.Text.RegularExpressions
 Imports System.Web
 Imports Xunit
 
-' Issue: technicians open, edit, close, reopen and delete a case; read, reply to and forward its
+' Technicians open, edit, close, reopen and delete a case; read, reply to and forward its
 ' e-mails; attach files (loadcase.aspx, loademail.aspx, fileuploader.aspx).
 Public Class TechnicianCaseTests
     Private Const Case1001 As String = "loadcase.aspx?id=1001&entryid=C3F9A1010001"

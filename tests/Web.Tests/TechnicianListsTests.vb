@@ -2,7 +2,7 @@ Imports System.Text.RegularExpressions
 Imports System.Web
 Imports Xunit
 
-' Issue 3: technicians list their cases (mycases.aspx) and other cases (othercases.aspx); the back end
+' Technicians list their cases (mycases.aspx) and other cases (othercases.aspx); the back end
 ' stand-in answers the requests (its sample store: john has 1001 open and 1003 resolved, mary 1002).
 Public Class TechnicianListsTests
     Private Const Timer As String = "TimerListAllMyCases"

@@ -1,6 +1,6 @@
 Imports Xunit
 
-' Issue: technicians sign in and out of the technician site.
+' Technicians sign in and out of the technician site.
 Public Class TechnicianLoginTests
     <Fact>
     Public Sub LoginPageWithoutSessionSaysNotLoggedOn()

@@ -4,7 +4,7 @@ Imports System.Text.RegularExpressions
 Imports System.Web
 Imports Xunit
 
-' Issue: technicians log a new case (newcase.aspx) and see its confirmation (confirmation.aspx).
+' Technicians log a new case (newcase.aspx) and see its confirmation (confirmation.aspx).
 Public Class TechnicianNewCaseTests
     Private Shared Function NewCasePage() As Browser
         Dim b = Browser.SignedInTechnician()
