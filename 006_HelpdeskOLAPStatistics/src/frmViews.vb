@@ -39,7 +39,7 @@ Public Class frmViews
                 i = i + 1
 
                 '171:
-                lvwViewName = lv.Items.Add(strViewFile, System.IO.Path.GetFileNameWithoutExtension(strViewFile), "view")
+                lvwViewName = lv.Items.Add(strViewFile, fncGetFileNameWithoutExtension(fncGetFileName(strViewFile)), "view")
                 ' The full path is kept in Tag because Load and Remove both read it from there.
                 lvwViewName.Tag = strViewFile
 
