@@ -554,6 +554,7 @@ Public Class _LoadMyCase
         objXMLFile.Load(strFile)
         Dim strAttachments As String
         Try
+            If StrComp(GetTagValueFromXMLDocument(objXMLFile, "CallerEmail"), Session.Item("CustomerSession"), CompareMethod.Text) <> 0 Then Throw New UnauthorizedAccessException()
             lblCaseNumber.Text = GetTagValueFromXMLDocument(objXMLFile, "CaseNumber")
             spanCaseBody.InnerHtml = GetTagValueFromXMLDocument(objXMLFile, "Description")
             txtNotes.Text = GetTagValueFromXMLDocument(objXMLFile, "Notes")

@@ -87,6 +87,12 @@ Public Class CustomerCasesTests
         Assert.Matches("(?s)name=""txtNotes""[^>]*>[^<]*ordered a new roller.</textarea>", page)
         Assert.Contains(">printer-log.txt</a>", page)
         Assert.Contains("paper jam in tray 2", Download(b, page, "printer-log.txt"))
+
+        ' Another customer's case, opened by its number and entry id, is not shown.
+        b.Open("loadmycase.aspx?id=1002&entryid=C3F9A1020002")
+        page = b.TickUntil("TimerLoadCase", "Case 1002 could not be displayed.")
+        Assert.Contains("Case 1002 could not be displayed.", page)
+        Assert.DoesNotContain("Outlook cannot send e-mail", page)
     End Sub
 
     <Fact>
